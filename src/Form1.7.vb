@@ -34,12 +34,12 @@ Partial Public Class Form1
                 ComboBox倒频.SelectedIndex = (Channel_Data_Byte(&HD3D) And Bit5) >> 5
                 ComboBox差频方向.SelectedIndex = (Channel_Data_Byte(&HD3D) And (Bit3 Or Bit4)) >> 3
                 TextBox差频值.Text = CStr(SFT_Freq(&HCB8))
-                ' Channel A's record starts at 0xD50 + A*16, so channel 2 is at 0xD70. Its name
+                ' Channel A's record starts at 0xD40 + A*16, so channel 2 is at 0xD60. Its name
                 ' starts at 0x19C0 + A*8.
                 For A = 0 To CHSUM - 1
 
-                    DataGridView1.Item("Column接收频率", A).Value = Channel_Freq(A * &H10 + &HD50)
-                    DataGridView1.Item("Column发射频率", A).Value = Channel_Freq(A * &H10 + &HD50 + 4)
+                    DataGridView1.Item("Column接收频率", A).Value = Channel_Freq(A * &H10 + &HD40)
+                    DataGridView1.Item("Column发射频率", A).Value = Channel_Freq(A * &H10 + &HD40 + 4)
                     F_None = False
                     ' A channel is shown as empty if its RX frequency text is "" or its status bit
                     ' at 0xCE0 is not set.
@@ -56,21 +56,21 @@ Partial Public Class Form1
                         ' A tone that is not already in the column's list is added first, because
                         ' a DataGridViewComboBoxCell raises DataError for a value outside its
                         ' Items.
-                        If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + &HD50 + 8, Column亚音频解码.Items.Item(0))) = False Then
-                            Column亚音频解码.Items.Add(CTCSS_DCS_Freq(A * &H10 + &HD50 + 8, Column亚音频解码.Items.Item(0)))
+                        If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + &HD40 + 8, Column亚音频解码.Items.Item(0))) = False Then
+                            Column亚音频解码.Items.Add(CTCSS_DCS_Freq(A * &H10 + &HD40 + 8, Column亚音频解码.Items.Item(0)))
                         End If
-                        DataGridView1.Item("Column亚音频解码", A).Value = CTCSS_DCS_Freq(A * &H10 + &HD50 + 8, Column亚音频解码.Items(0))
-                        If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + &HD50 + &HA, Column亚音频编码.Items.Item(0))) = False Then
-                            Column亚音频编码.Items.Add(CTCSS_DCS_Freq(A * &H10 + &HD50 + &HA, Column亚音频编码.Items.Item(0)))
+                        DataGridView1.Item("Column亚音频解码", A).Value = CTCSS_DCS_Freq(A * &H10 + &HD40 + 8, Column亚音频解码.Items(0))
+                        If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + &HD40 + &HA, Column亚音频编码.Items.Item(0))) = False Then
+                            Column亚音频编码.Items.Add(CTCSS_DCS_Freq(A * &H10 + &HD40 + &HA, Column亚音频编码.Items.Item(0)))
                         End If
-                        DataGridView1.Item("Column亚音频编码", A).Value = CTCSS_DCS_Freq(A * &H10 + &HD50 + &HA, Column亚音频编码.Items(0))
+                        DataGridView1.Item("Column亚音频编码", A).Value = CTCSS_DCS_Freq(A * &H10 + &HD40 + &HA, Column亚音频编码.Items(0))
                         ' Grid cells take the item text picked by the bit field, not the index.
-                        DataGridView1.Item("Column繁忙禁发", A).Value = Column繁忙禁发.Items(Channel_Data_Byte(A * &H10 + &HD50 + &HC) And (Bit0 Or Bit1))
-                        DataGridView1.Item("Column宽窄带", A).Value = Column宽窄带.Items((Channel_Data_Byte(A * &H10 + &HD50 + &HC) And Bit2) >> 2)
-                        DataGridView1.Item("Column扫描添加", A).Value = Column扫描添加.Items((Channel_Data_Byte(A * &H10 + &HD50 + &HC) And Bit4) >> 4)
-                        DataGridView1.Item("Column发射功率", A).Value = Column发射功率.Items((Channel_Data_Byte(A * &H10 + &HD50 + &HC) And Bit5) >> 5)
-                        DataGridView1.Item("ColumnDTMF", A).Value = ColumnDTMF.Items((Channel_Data_Byte(A * &H10 + &HD50 + &HC) And Bit7) >> 7)
-                        DataGridView1.Item("Column倒频", A).Value = Column倒频.Items((Channel_Data_Byte(A * &H10 + &HD50 + &HD) And Bit5) >> 5)
+                        DataGridView1.Item("Column繁忙禁发", A).Value = Column繁忙禁发.Items(Channel_Data_Byte(A * &H10 + &HD40 + &HC) And (Bit0 Or Bit1))
+                        DataGridView1.Item("Column宽窄带", A).Value = Column宽窄带.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit2) >> 2)
+                        DataGridView1.Item("Column扫描添加", A).Value = Column扫描添加.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit4) >> 4)
+                        DataGridView1.Item("Column发射功率", A).Value = Column发射功率.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit5) >> 5)
+                        DataGridView1.Item("ColumnDTMF", A).Value = ColumnDTMF.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit7) >> 7)
+                        DataGridView1.Item("Column倒频", A).Value = Column倒频.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HD) And Bit5) >> 5)
                         DataGridView1.Item("Column信道别名", A).Value = Channel_Name(A * &H8 + &H19C0)
                     End If
                 Next
@@ -403,8 +403,8 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' With 199 records of 16 bytes from 0xD50, the last one is at 0x19B0 and ends at 0x19BF, right
-    ''' before the names at 0x19C0.
+    ''' With 199 records of 16 bytes from 0xD40, the last one is at 0x19A0 and ends at 0x19AF, below
+    ''' the names at 0x19C0.
     ''' </summary>
     Public CHSUM As Integer = 199
     Public MyCollections As New Microsoft.VisualBasic.Collection

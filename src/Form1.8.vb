@@ -305,7 +305,7 @@ Partial Public Class Form1
         End Select
     End Sub
  
-    Private Sub TextBoxPTTID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBoxPTTID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxPTTID.KeyPress
         ' Allows DTMF keys 0-9, *, # and A-D in either case, plus Backspace.
         If Char.IsDigit(e.KeyChar) Or CStr(e.KeyChar) = "#" Or CStr(e.KeyChar) = "*" Or CStr(e.KeyChar) = "A" Or CStr(e.KeyChar) = "B" Or CStr(e.KeyChar) = "C" Or CStr(e.KeyChar) = "D" Or e.KeyChar = Chr(8) Or CStr(e.KeyChar) = "a" Or CStr(e.KeyChar) = "b" Or CStr(e.KeyChar) = "c" Or CStr(e.KeyChar) = "d" Then
             e.Handled = False
@@ -525,10 +525,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only D, N, I, digits, '.' and Backspace (Chr(8)) reach ComboBox亚音频解码, so only the characters
+    ''' Only D, N, I, digits, '.' and Backspace (Chr(8)) reach ComboBox亚音频编码, so only the characters
     ''' of the two tone forms can be typed.
     ''' </summary>
-    Private Sub ComboBox亚音频编码_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频解码.KeyPress
+    Private Sub ComboBox亚音频编码_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频编码.KeyPress
         If CStr(e.KeyChar) = "D" Or CStr(e.KeyChar) = "N" Or CStr(e.KeyChar) = "I" Or Char.IsDigit(e.KeyChar) Or CStr(e.KeyChar) = "." Or e.KeyChar = Chr(8) Then
 
             e.Handled = False

@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' Text starting with "D" must be exactly five characters ending in "N" or "I". Anything else,
     ''' including empty or unparsable text, resets to the first item, so the list must not be empty.
     ''' </summary>
-    Private Sub ComboBox亚音频编码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频解码.Validating
+    Private Sub ComboBox亚音频编码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频编码.Validating
         Dim C_Data As Double
         Dim Text As String = ComboBox亚音频编码.Text
         If Text.Length > 0 AndAlso Text.Substring(0, 1) = "D" Then
