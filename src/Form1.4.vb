@@ -465,6 +465,7 @@ Partial Public Class Form1
         RSR232Add = add
         ' Step size in bytes; Get_RSR232_Address advances the offset by this amount.
         RSR232ByteJS = 16
+        RSR232Stact = 0 '从握手开始
         Rsr232Received_JS = 1 '读取接收的字节数
 
         DataTAB_Index = 0 '开始记录为0
@@ -570,7 +571,7 @@ Partial Public Class Form1
         Else
             ' The offset carries into the page: offset 240 plus 16 gives 256, so the page goes up
             ' by 1 and the offset becomes 0.
-            Address = RSR232Add + RSR232ByteJS
+            Address = CInt(RSR232Add) + RSR232ByteJS
             If Address >= 256 Then
                 RSR232Page = RSR232Page + Address \ 256
                 RSR232Add = Address Mod 256

@@ -1,12 +1,7 @@
 Imports System.IO
-Imports System.Reflection
 
 ' Issue 3's jobs, through Form1 as the program makes it (My.Forms' default instance).
 Public Class FormTests
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
-    End Sub
-
     ' Types text into a grid cell as a user does and leaves the cell.
     Friend Shared Sub Type(ByVal f As SMP328U04.Form1, ByVal col As Integer, ByVal row As Integer, ByVal text As String)
         f.DataGridView1.CurrentCell = f.DataGridView1(col, row)
@@ -127,20 +122,20 @@ Public Class FormTests
         Ui.Run(Sub()
                    Dim f = Ui.Form1()
                    f.TextBox接收频率.Text = "435"
-                   Raise(f.TextBox接收频率, "OnLostFocus")
+                   Ui.Raise(f.TextBox接收频率, "OnLostFocus", EventArgs.Empty)
                    f.TextBox发射频率.Text = "440"
-                   Raise(f.TextBox发射频率, "OnLostFocus")
+                   Ui.Raise(f.TextBox发射频率, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("435.00000", f.TextBox接收频率.Text)
                    Assert.Equal(1, f.ComboBox差频方向.SelectedIndex)
                    Assert.Equal("005.00000", f.TextBox差频值.Text)
                    f.ComboBox差频方向.SelectedIndex = 2
-                   Raise(f.ComboBox差频方向, "OnLostFocus")
+                   Ui.Raise(f.ComboBox差频方向, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("430.00000", f.TextBox发射频率.Text)
                    f.TextBox差频值.Text = "0.6"
-                   Raise(f.TextBox差频值, "OnLostFocus")
+                   Ui.Raise(f.TextBox差频值, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("434.40000", f.TextBox发射频率.Text)
                    f.ComboBox差频方向.SelectedIndex = 0
-                   Raise(f.ComboBox差频方向, "OnLostFocus")
+                   Ui.Raise(f.ComboBox差频方向, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("435.00000", f.TextBox发射频率.Text)
                End Sub)
     End Sub
@@ -171,7 +166,7 @@ Public Class FormTests
                    If names.Count = 0 Then names.Add("COM1")
                    Assert.Equal(names, f.COMToolStripMenuItem.Items.Cast(Of String).ToList())
                    f.COMToolStripMenuItem.SelectedIndex = names.Count - 1
-                   Raise(f.COMToolStripMenuItem, "OnMouseLeave")
+                   Ui.Raise(f.COMToolStripMenuItem, "OnMouseLeave", EventArgs.Empty)
                    Assert.Equal(names.Last, f.SerialPort1.PortName)
                    Assert.Equal(names.Last, f.ToolStripStatusLabel端口.Text)
                End Sub)

@@ -1,13 +1,7 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ' Issue 5: the channel read-back and the working-channel boxes.
 Public Class ReadBackTests
-    Private Shared Function Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs) As EventArgs
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-        Return e
-    End Function
-
     <Fact>
     Public Sub WrittenTableReadsBackIntoTheSameRows()
         Ui.Run(Sub()
@@ -40,14 +34,14 @@ Public Class ReadBackTests
                    Dim f = Ui.Form1()
                    f.ComboBox亚音频解码.Text = "D023N"
                    f.ComboBox亚音频编码.Text = "67"
-                   Raise(f.ComboBox亚音频编码, "OnValidating", New CancelEventArgs())
+                   Ui.Raise(f.ComboBox亚音频编码, "OnValidating", New CancelEventArgs())
                    Assert.Equal("67.0", f.ComboBox亚音频编码.Text)
                    f.ComboBox亚音频编码.Text = "D23N"
-                   Raise(f.ComboBox亚音频编码, "OnValidating", New CancelEventArgs())
+                   Ui.Raise(f.ComboBox亚音频编码, "OnValidating", New CancelEventArgs())
                    Assert.Equal("OFF", f.ComboBox亚音频编码.Text)
                    Assert.Equal("D023N", f.ComboBox亚音频解码.Text)
-                   Assert.True(DirectCast(Raise(f.ComboBox亚音频编码, "OnKeyPress", New KeyPressEventArgs("X"c)), KeyPressEventArgs).Handled)
-                   Assert.False(DirectCast(Raise(f.ComboBox亚音频编码, "OnKeyPress", New KeyPressEventArgs("D"c)), KeyPressEventArgs).Handled)
+                   Assert.True(DirectCast(Ui.Raise(f.ComboBox亚音频编码, "OnKeyPress", New KeyPressEventArgs("X"c)), KeyPressEventArgs).Handled)
+                   Assert.False(DirectCast(Ui.Raise(f.ComboBox亚音频编码, "OnKeyPress", New KeyPressEventArgs("D"c)), KeyPressEventArgs).Handled)
                End Sub)
     End Sub
 
@@ -55,9 +49,9 @@ Public Class ReadBackTests
     Public Sub PttIdBoxTakesDtmfKeysOnly()
         Ui.Run(Sub()
                    Dim f = Ui.Form1()
-                   Assert.True(DirectCast(Raise(f.TextBoxPTTID, "OnKeyPress", New KeyPressEventArgs("E"c)), KeyPressEventArgs).Handled)
-                   Assert.False(DirectCast(Raise(f.TextBoxPTTID, "OnKeyPress", New KeyPressEventArgs("d"c)), KeyPressEventArgs).Handled)
-                   Assert.False(DirectCast(Raise(f.TextBoxPTTID, "OnKeyPress", New KeyPressEventArgs("#"c)), KeyPressEventArgs).Handled)
+                   Assert.True(DirectCast(Ui.Raise(f.TextBoxPTTID, "OnKeyPress", New KeyPressEventArgs("E"c)), KeyPressEventArgs).Handled)
+                   Assert.False(DirectCast(Ui.Raise(f.TextBoxPTTID, "OnKeyPress", New KeyPressEventArgs("d"c)), KeyPressEventArgs).Handled)
+                   Assert.False(DirectCast(Ui.Raise(f.TextBoxPTTID, "OnKeyPress", New KeyPressEventArgs("#"c)), KeyPressEventArgs).Handled)
                End Sub)
     End Sub
 End Class

@@ -46,6 +46,13 @@ Public Module Ui
         Return f
     End Function
 
+    ' Raises a control's or tool strip item's event through its protected On... method, as Windows
+    ' Forms does when the user acts, and returns the event's arguments.
+    Public Function Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs) As EventArgs
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+        Return e
+    End Function
+
     ' Pumps messages on the UI thread until cond holds or the time runs out.
     Public Function PumpUntil(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Integer = 60) As Boolean
         Dim limit = DateTime.Now.AddSeconds(seconds)
@@ -64,7 +71,9 @@ Public Module Ui
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
                                    If f.Modal AndAlso Not keep.Contains(f) Then
-                                       Closed.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                       ' Mono's message box keeps its text in a private field.
+                                       Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                       Closed.Add(f.Text & ": " & If(text Is Nothing, "", text.GetValue(f)))
                                        f.Close()
                                    End If
                                Next
