@@ -114,6 +114,7 @@ Public Class FormTests
                        Assert.Contains("D777N", c.Items.Cast(Of String))
                        Assert.DoesNotContain("D23N", c.Items.Cast(Of String))
                    Next
+                   f.新建NToolStripMenuItem.PerformClick()
                End Sub)
     End Sub
 

@@ -5,23 +5,25 @@ Imports System.IO
 ' other end.
 Public Class RadioLink
     Implements IDisposable
-    Public Const Port As String = "/tmp/smp328-test-port"
-    Public ReadOnly MemoryFile As String = Path.Combine(Path.GetTempPath(), "smp328-test-radio.bin")
+    ' Names of this run's own, so that a pair left by an earlier run cannot take them away.
+    Public Shared ReadOnly Port As String = "/tmp/smp328-port-" & Process.GetCurrentProcess().Id
+    Private Shared ReadOnly RadioEnd As String = "/tmp/smp328-radio-" & Process.GetCurrentProcess().Id
+    Public ReadOnly MemoryFile As String = RadioEnd & ".bin"
     Private ReadOnly Socat, Radio As Process
 
     Public Sub New()
-        File.Delete(MemoryFile)
-        Socat = Process.Start("socat", "pty,link=" & Port & ",raw,echo=0 pty,link=/tmp/smp328-test-radio,raw,echo=0")
-        Do Until File.Exists(Port) AndAlso File.Exists("/tmp/smp328-test-radio")
+        Socat = Process.Start("socat", "pty,link=" & Port & ",raw,echo=0 pty,link=" & RadioEnd & ",raw,echo=0")
+        Do Until File.Exists(Port) AndAlso File.Exists(RadioEnd)
             Threading.Thread.Sleep(50)
         Loop
         Dim exe = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(RadioLink).Assembly.Location), "../../../../../stubs/radio/bin/Debug/net48/Radio.exe"))
-        Radio = Process.Start("mono", """" & exe & """ /tmp/smp328-test-radio " & MemoryFile)
+        Radio = Process.Start("mono", """" & exe & """ " & RadioEnd & " " & MemoryFile)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Radio.Kill()
         Socat.Kill()
+        File.Delete(MemoryFile)
     End Sub
 End Class
 
@@ -172,6 +174,7 @@ Public Class RadioTests
     Public Sub StopMidTransferClosesThePort()
         Ui.Run(Sub()
                    Dim f = Ui.Form1()
+                   f.新建NToolStripMenuItem.PerformClick()
                    f.TextBox写频密码.Text = ""
                    Transfer(Sub() f.写频WToolStripMenuItem.PerformClick(), WriteDialog(), WriteDialog().Button1, 800)
                    Assert.False(f.SerialPort1.IsOpen)
