@@ -53,17 +53,6 @@ Public Module Ui
         Return e
     End Function
 
-    ' Pumps messages on the UI thread until cond holds or the time runs out.
-    Public Function PumpUntil(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Integer = 60) As Boolean
-        Dim limit = DateTime.Now.AddSeconds(seconds)
-        Do Until cond()
-            If DateTime.Now > limit Then Return False
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop
-        Return True
-    End Function
-
     ' Runs a step that opens modal windows (message boxes, dialogs) and closes each one that is not
     ' in keep, recording its text, so an unattended test never blocks.
     Public Sub Closing(ByVal act As Action, ParamArray keep() As Form)
