@@ -87,9 +87,9 @@ Partial Public Class Form1
                 If Column亚音频编码.Items.Item(0) = DataGridView1.Item("Column亚音频编码", i).Value Then
                     DataGridView1.Item("Column亚音频编码", i).Value = DataGridView1.Item("Column亚音频解码", i).Value
                 End If
-                Case 8 '信道别名
+                Case 10 '信道别名
                 If "" = DataGridView1.Item("Column信道别名", i).Value Then
-                    DataGridView1.Item("Column信道别名", i).Value = ""
+                    DataGridView1.Item("Column信道别名", i).Value = "CH." + String.Format("{0:000}", (i + 1))
                 End If
             End Select
 
@@ -115,6 +115,7 @@ Partial Public Class Form1
             Dim tb As New DataGridViewTextBoxEditingControl
             tb = e.Control
             tb = e.Control
+            RemoveHandler tb.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb.KeyPress, AddressOf Cells_KeyPress
         ElseIf DataGridView1.CurrentCell.ColumnIndex = 2 Or DataGridView1.CurrentCell.ColumnIndex = 3 Then
             EditCellComboBox = New DataGridViewComboBoxEditingControl
@@ -124,6 +125,7 @@ Partial Public Class Form1
             EditCellComboBox.DropDownStyle = ComboBoxStyle.DropDown
             EditCellComboBox.MaxLength = 5
             EditCellComboBox.AutoCompleteCustomSource.Clear()
+            RemoveHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
             AddHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf DataGridView1.CurrentCell.ColumnIndex = 10 Then
             Dim tb2 As New DataGridViewTextBoxEditingControl
@@ -132,6 +134,7 @@ Partial Public Class Form1
             ' Alias text is forced to upper case while it is typed.
             tb2.CharacterCasing = CharacterCasing.Upper
             F_KeyPress = False
+            RemoveHandler tb2.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb2.KeyPress, AddressOf Cells_KeyPress
         End If
     End Sub
@@ -246,14 +249,16 @@ Partial Public Class Form1
     'CreateObject Listbox刷新
     '********COM口********
     Private Sub COMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMToolStripMenuItem.Click
-        ' The index is saved before Clear, because clearing the list drops the selection.
+        ' The port name is saved before Clear, because clearing the list drops the selection, and
+        ' the port is found again by name, because the list may shrink or reorder.
         Dim intport As Integer
-        intport = COMToolStripMenuItem.ComboBox.SelectedIndex
+        Dim strport As String = COMToolStripMenuItem.ComboBox.Text
         COMToolStripMenuItem.ComboBox.Items.Clear()
         GetSerialPortNames()
+        intport = COMToolStripMenuItem.ComboBox.FindStringExact(strport)
 
         ' If the typed or earlier port is no longer listed, the first port is selected instead.
-        If -1 = COMToolStripMenuItem.ComboBox.FindString(COMToolStripMenuItem.ComboBox.Text) Then
+        If -1 = intport Then
             COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         Else
             COMToolStripMenuItem.ComboBox.SelectedIndex = intport
@@ -304,6 +309,7 @@ Partial Public Class Form1
         ' Row headers show 1-based channel numbers, drawn 10 pixels right of and 5 pixels below
         ' the row's corner; row index 0 shows "1".
         e.Graphics.DrawString((e.RowIndex + 1).ToString(), DataGridView1.DefaultCellStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        b.Dispose()
     End Sub '****ROW****
 
     '********读频********

@@ -31,6 +31,7 @@ Partial Public Class Form1
             Language = Config_File.ReadLine '语言选择
             Config_File.Close()
         Else
+            Try
             TextBox接收频率.Text = Config_File.ReadLine '接收带信息
             TextBox发射频率.Text = Config_File.ReadLine '发射频率
 
@@ -90,20 +91,20 @@ Partial Public Class Form1
                     End If
 
                     ' List columns are stored as the item's position in the column's Items, so "1"
-                    ' picks the second item; the text from the file becomes an index through late
-                    ' binding under Option Strict Off.
-                    DataGridView1.Item("Column繁忙禁发", Channel_Index).Value = Column繁忙禁发.Items(Config_File.ReadLine) '繁忙禁发
-                    DataGridView1.Item("Column宽窄带", Channel_Index).Value = Column宽窄带.Items(Config_File.ReadLine) '宽窄带
-                    DataGridView1.Item("Column扫描添加", Channel_Index).Value = Column扫描添加.Items(Config_File.ReadLine) '扫描
-                    DataGridView1.Item("Column发射功率", Channel_Index).Value = Column发射功率.Items(Config_File.ReadLine) '发射功率
-                    DataGridView1.Item("ColumnDTMF", Channel_Index).Value = ColumnDTMF.Items(Config_File.ReadLine) 'DTMF
-                    DataGridView1.Item("Column倒频", Channel_Index).Value = Column倒频.Items(Config_File.ReadLine) '倒频
+                    ' picks the second item; the text from the file becomes an index under Option
+                    ' Strict Off, and -1 (a cell that held no listed item) gives an empty cell.
+                    DataGridView1.Item("Column繁忙禁发", Channel_Index).Value = Get_Item(Column繁忙禁发.Items, Config_File.ReadLine) '繁忙禁发
+                    DataGridView1.Item("Column宽窄带", Channel_Index).Value = Get_Item(Column宽窄带.Items, Config_File.ReadLine) '宽窄带
+                    DataGridView1.Item("Column扫描添加", Channel_Index).Value = Get_Item(Column扫描添加.Items, Config_File.ReadLine) '扫描
+                    DataGridView1.Item("Column发射功率", Channel_Index).Value = Get_Item(Column发射功率.Items, Config_File.ReadLine) '发射功率
+                    DataGridView1.Item("ColumnDTMF", Channel_Index).Value = Get_Item(ColumnDTMF.Items, Config_File.ReadLine) 'DTMF
+                    DataGridView1.Item("Column倒频", Channel_Index).Value = Get_Item(Column倒频.Items, Config_File.ReadLine) '倒频
                     DataGridView1.Item("Column信道别名", Channel_Index).Value = Config_File.ReadLine '信道名
                 End If
             Next Channel_Index
             ' If a later setting line is missing or cannot be converted, the exception is
             ' swallowed here: settings already read keep their new values, the rest keep their old
-            ' ones, and the file is still closed below.
+            ' ones. The file is closed below whatever is thrown.
             Try
                 ComboBox自动关机.SelectedIndex = Config_File.ReadLine '自动关机
                 ComboBox静噪等级.SelectedIndex = Config_File.ReadLine '静噪等级
@@ -237,9 +238,16 @@ Partial Public Class Form1
             Catch ex As Exception
 
             End Try
-            Config_File.Close()
+            Finally
+                Config_File.Close()
+            End Try
         End If
     End Sub
+    ' The item at a saved list position; -1, saved for a cell that held no listed item, gives "".
+    Function Get_Item(ByVal Items As DataGridViewComboBoxCell.ObjectCollection, ByVal Index As Integer) As Object
+        If Index < 0 Then Return ""
+        Return Items(Index)
+    End Function
 
     '电脑自动保存信道...
     Public Sub WriteLine_Text(ByVal File_Name As String) '保存设备信息
@@ -259,7 +267,7 @@ Partial Public Class Form1
             Config_File.WriteLine(Language)
             Config_File.Close()
         Else
-
+            Try
 
             Config_File.WriteLine(TextBox接收频率.Text)
             Config_File.WriteLine(TextBox发射频率.Text)
@@ -319,7 +327,7 @@ Partial Public Class Form1
 
                     Config_File.WriteLine(Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", Channel_Index).Value)) '倒频
 
-                    Config_File.WriteLine(DataGridView1.Item("Column信道别名", Channel_Index).Value.ToString) '信道别名
+                    Config_File.WriteLine(DataGridView1.Item("Column信道别名", Channel_Index).Value) '信道别名
 
                 End If
             Next Channel_Index
@@ -426,7 +434,9 @@ Partial Public Class Form1
             Config_File.WriteLine(TextBox窄4095MHZ频偏.Text)
             Config_File.WriteLine(TextBox窄4550MHZ频偏.Text)
 
-            Config_File.Close()
+            Finally
+                Config_File.Close()
+            End Try
         End If
     End Sub
     '串口处理函数

@@ -104,7 +104,7 @@ Partial Public Class Form1
             If F_None Then
                 '擦除DB
                 For j = 0 To 15
-                    Channel_Data_Byte(i * 16 + j) = 255
+                    Channel_Data_Byte(i * 16 + &HD40 + j) = 255
                 Next
                 ' An empty row is marked deleted in both status tables, 0xCE0 and 0xD00.
                 CHStatus_Write(i, "删除", &HCE0)

@@ -325,8 +325,13 @@ Partial Public Class Form1
                     SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString()
                     ' 300 ticks. The real time depends on Timer1.Interval.
                     RSR232Time = 300
-                    SerialPort1.Open()
-                    UART_Send_COM_START()
+                    ' A listed port that cannot be opened is passed over like one that does not
+                    ' answer: the next timeout moves on.
+                    Try
+                        SerialPort1.Open()
+                        UART_Send_COM_START()
+                    Catch ex As Exception
+                    End Try
                 End If
             Else
                 Select Case RSR232Stact

@@ -20,8 +20,8 @@ Partial Public Class Form1
             ApplyResouce(ctl, res)
 
             ' ToolStrip items are not in Controls, so they are walked through the ToolStrip
-            ' overload.
-            If ctl.GetType().IsSubclassOf(GetType(ToolStrip)) Then
+            ' overload, for a plain ToolStrip as for a MenuStrip or StatusStrip.
+            If TypeOf ctl Is ToolStrip Then
 
                 ApplyResouce(DirectCast(ctl, ToolStrip), res)
 
@@ -178,7 +178,7 @@ Partial Public Class Form1
     '发射频率
     Private Sub TextBox发射频率_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox发射频率.LostFocus
         Dim Freq_Temp1 As Double
-        If TextBox发射频率.Text = "" Then
+        If Not IsNumeric(TextBox发射频率.Text) Then
             Freq_Temp1 = 144
         Else
             Freq_Temp1 = CDbl(Me.TextBox发射频率.Text)
@@ -200,7 +200,7 @@ Partial Public Class Form1
     '接收频率
     Private Sub TextBox接收频率_LostFocus(sender As System.Object, e As System.EventArgs) Handles TextBox接收频率.LostFocus
         Dim Freq_Temp1 As Double
-        If TextBox接收频率.Text = "" Then
+        If Not IsNumeric(TextBox接收频率.Text) Then
             Freq_Temp1 = 144
         Else
             Freq_Temp1 = CDbl(Me.TextBox接收频率.Text)
@@ -280,11 +280,12 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' The offset is checked against the SFT bounds rather than the TX/RX bounds. A rejected offset
-    ''' (0) shows as "000.00000" and, for directions 1 and 2, puts TX on RX.
+    ''' (0) shows as "000.00000" and, for directions 1 and 2, puts TX on RX. A TX that
+    ''' Freq_Change_Value rejects falls back to simplex, as in ComboBox差频方向_LostFocus.
     ''' </summary>
     Private Sub TextBox差频值_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox差频值.LostFocus
         Dim SFTFreq_Temp1 As Double
-        If TextBox差频值.Text = "" Then
+        If Not IsNumeric(TextBox差频值.Text) Then
             SFTFreq_Temp1 = 0
         Else
             SFTFreq_Temp1 = CDbl(Me.TextBox差频值.Text)
@@ -296,13 +297,18 @@ Partial Public Class Form1
             Case 0
 
             Case 2
-                SFTFreq_Temp1 = CDbl(Me.TextBox接收频率.Text) - SFTFreq_Temp1
+                SFTFreq_Temp1 = CDbl(Freq_Change_Value(CDbl(Me.TextBox接收频率.Text) - SFTFreq_Temp1, MaxFreq, MinFreq))
                 Me.TextBox发射频率.Text = String.Format("{0:000.00000}", SFTFreq_Temp1)
 
             Case 1
-                SFTFreq_Temp1 = CDbl(Me.TextBox接收频率.Text) + SFTFreq_Temp1
+                SFTFreq_Temp1 = CDbl(Freq_Change_Value(CDbl(Me.TextBox接收频率.Text) + SFTFreq_Temp1, MaxFreq, MinFreq))
                 Me.TextBox发射频率.Text = String.Format("{0:000.00000}", SFTFreq_Temp1)
         End Select
+        If SFTFreq_Temp1 = 0 And ComboBox差频方向.SelectedIndex <> 0 Then
+            Me.TextBox发射频率.Text = Me.TextBox接收频率.Text
+            TextBox差频值.Text = String.Format("{0:000.00000}", 0)
+            ComboBox差频方向.SelectedIndex = 0
+        End If
     End Sub
  
     Private Sub TextBoxPTTID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxPTTID.KeyPress
@@ -499,11 +505,11 @@ Partial Public Class Form1
         If Me.DataGridView1.CurrentCell.ColumnIndex = 2 Then
 
 
-            If Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
+            If Column亚音频解码.Items.Contains(SubToneStr) = False Then
                 Column亚音频解码.Items.Add(SubToneStr)
                 Me.DataGridView1.Item("Column亚音频解码", I_Rowindex).Value = SubToneStr
 
-                If Column亚音频编码.Items.Contains(e.FormattedValue) = False Then
+                If Column亚音频编码.Items.Contains(SubToneStr) = False Then
                     Column亚音频编码.Items.Add(SubToneStr)
 
                 End If
@@ -511,11 +517,11 @@ Partial Public Class Form1
         End If
         If Me.DataGridView1.CurrentCell.ColumnIndex = 3 Then
 
-            If Column亚音频编码.Items.Contains(e.FormattedValue) = False Then
+            If Column亚音频编码.Items.Contains(SubToneStr) = False Then
                 Column亚音频编码.Items.Add(SubToneStr)
                 Me.DataGridView1.Item("Column亚音频编码", I_Rowindex).Value = SubToneStr
 
-                If Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
+                If Column亚音频解码.Items.Contains(SubToneStr) = False Then
                     Column亚音频解码.Items.Add(SubToneStr)
                 End If
             End If

@@ -79,7 +79,7 @@ Partial Public Class SplashScreen2
         Me.Version.Name = "Version"
         Me.Version.Size = New System.Drawing.Size(241, 20)
         Me.Version.TabIndex = 1
-        Me.Version.Text = "Copyright {0}.{1:00}"
+        Me.Version.Text = "Version {0}.{1:00}"
         '
         'Copyright
         '

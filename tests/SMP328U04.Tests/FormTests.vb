@@ -18,6 +18,7 @@ Public Class FormTests
                    Assert.Equal("文件(&F)", f.文件FToolStripMenuItem.Text)
                    Assert.Equal("发射功率", f.Column发射功率.HeaderText)
                    Assert.Equal("低", f.Column发射功率.Items(0))
+                   Assert.Equal("新建", f.ToolStripButton1.Text)
                    Assert.Equal("宽带", f.ComboBox宽窄带.Items(0))
                    Assert.Equal("zh-CHS", File.ReadAllText(Path.Combine(Application.StartupPath, "语言")).Trim())
                    ' The next start reads the language file whatever the default is.
@@ -31,6 +32,7 @@ Public Class FormTests
                    Assert.Equal("&File", f.文件FToolStripMenuItem.Text)
                    Assert.Equal("Power", f.Column发射功率.HeaderText)
                    Assert.Equal("Wide", f.ComboBox宽窄带.Items(0))
+                   Assert.Equal("New", f.ToolStripButton1.Text)
                    Assert.Equal("en", File.ReadAllText(Path.Combine(Application.StartupPath, "语言")).Trim())
                End Sub)
     End Sub
@@ -63,6 +65,11 @@ Public Class FormTests
                    Type(f, 0, 4, "145.50000")
                    f.DataGridView1.Item("Column亚音频编码", 4).Value = "D023N"
                    f.DataGridView1.Item("Column宽窄带", 4).Value = f.Column宽窄带.Items(1)
+                   ' A filled channel with no name, and one with a list cell left unset (saved as -1).
+                   Type(f, 0, 6, "146.00000")
+                   f.DataGridView1.Item("Column信道别名", 6).Value = Nothing
+                   Type(f, 0, 7, "147.00000")
+                   f.DataGridView1.Item("Column倒频", 7).Value = ""
                    f.ComboBox优先信道.SelectedIndex = 7
                    f.CheckBox扩频.Checked = False
                    f.TextBoxPTTID.Text = "12AB"
@@ -78,6 +85,9 @@ Public Class FormTests
                    Assert.Equal("Narrow", f.DataGridView1.Item("Column宽窄带", 4).Value)
                    Assert.Equal("CH.005", f.DataGridView1.Item("Column信道别名", 4).Value)
                    Assert.Equal("", f.DataGridView1.Item("Column接收频率", 5).Value)
+                   Assert.Equal("", f.DataGridView1.Item("Column信道别名", 6).Value)
+                   Assert.Equal("147.00000", f.DataGridView1.Item("Column发射频率", 7).Value)
+                   Assert.Equal("", f.DataGridView1.Item("Column倒频", 7).Value)
                    Assert.Equal(7, f.ComboBox优先信道.SelectedIndex)
                    Assert.False(f.CheckBox扩频.Checked)
                    Assert.Equal("12AB", f.TextBoxPTTID.Text)
@@ -138,6 +148,19 @@ Public Class FormTests
                    f.ComboBox差频方向.SelectedIndex = 0
                    Ui.Raise(f.ComboBox差频方向, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal("435.00000", f.TextBox发射频率.Text)
+                   ' Text that is no number falls back to 144 MHz.
+                   f.TextBox发射频率.Text = "."
+                   Ui.Raise(f.TextBox发射频率, "OnLostFocus", EventArgs.Empty)
+                   Assert.Equal("144.00000", f.TextBox发射频率.Text)
+                   ' An offset that puts TX out of band falls back to simplex.
+                   f.TextBox接收频率.Text = "595"
+                   Ui.Raise(f.TextBox接收频率, "OnLostFocus", EventArgs.Empty)
+                   f.ComboBox差频方向.SelectedIndex = 1
+                   f.TextBox差频值.Text = "10"
+                   Ui.Raise(f.TextBox差频值, "OnLostFocus", EventArgs.Empty)
+                   Assert.Equal("595.00000", f.TextBox发射频率.Text)
+                   Assert.Equal(0, f.ComboBox差频方向.SelectedIndex)
+                   Assert.Equal("000.00000", f.TextBox差频值.Text)
                End Sub)
     End Sub
 
@@ -162,9 +185,15 @@ Public Class FormTests
     Public Sub PortMenuListsPortsAndSetsThePort()
         Ui.Run(Sub()
                    Dim f = Ui.Form1()
-                   f.COMToolStripMenuItem.PerformClick()
                    Dim names = My.Computer.Ports.SerialPortNames.ToList()
                    If names.Count = 0 Then names.Add("COM1")
+                   ' The chosen port stays chosen when another one leaves the list.
+                   f.COMToolStripMenuItem.Items.Clear()
+                   f.COMToolStripMenuItem.Items.Add("/dev/unplugged")
+                   f.COMToolStripMenuItem.Items.AddRange(names.ToArray())
+                   f.COMToolStripMenuItem.SelectedIndex = names.Count
+                   f.COMToolStripMenuItem.PerformClick()
+                   Assert.Equal(names.Last, f.COMToolStripMenuItem.Text)
                    Assert.Equal(names, f.COMToolStripMenuItem.Items.Cast(Of String).ToList())
                    f.COMToolStripMenuItem.SelectedIndex = names.Count - 1
                    Ui.Raise(f.COMToolStripMenuItem, "OnMouseLeave", EventArgs.Empty)

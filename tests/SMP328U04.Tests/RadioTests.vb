@@ -185,6 +185,34 @@ Public Class RadioTests
     End Sub
 
     <Fact>
+    Public Sub TimeoutPassesOverAListedPortThatCannotOpen()
+        Dim silent = "/tmp/smp328-silent-" & Process.GetCurrentProcess().Id
+        Dim socat = Process.Start("socat", "pty,link=" & silent & ",raw,echo=0 pty,link=" & silent & "-end,raw,echo=0")
+        Do Until File.Exists(silent) AndAlso File.Exists(silent & "-end")
+            Threading.Thread.Sleep(50)
+        Loop
+        Try
+            Ui.Run(Sub()
+                       Dim f = Ui.Form1()
+                       f.COMToolStripMenuItem.Items.Clear()
+                       f.COMToolStripMenuItem.Items.AddRange({silent, "/dev/no-such-port"})
+                       SMP328U04.publicva.COM_SelectIndex = 0
+                       Transfer(Sub()
+                                    f.SerialPort1.PortName = silent
+                                    f.读频RToolStripMenuItem.PerformClick()
+                                End Sub, ReadDialog(), ReadDialog().Button1)
+                       Assert.Equal(1, Ui.Closed.Count)
+                       Assert.Contains("Transmission interruption", Ui.Closed(0))
+                       Assert.False(f.Timer1.Enabled)
+                       Assert.False(ReadDialog().Visible)
+                       f.COMToolStripMenuItem.PerformClick()
+                   End Sub)
+        Finally
+            socat.Kill()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PortThatCannotOpenStartsNoTransfer()
         Ui.Run(Sub()
                    Dim f = Ui.Form1()
