@@ -60,35 +60,35 @@ Partial Public Class Form1
         ' 0xFF. This covers the bytes after the model name, bytes 6-7 of each menu name slot and
         ' unused music slot space. The fill must run first, and Channel_Data_Byte must hold at
         ' least 8201 entries.
-        For i = 0 To 8200
+        For i = 0 To C_DataTABSum
             Channel_Data_Byte(i) = 255
         Next
 
         '1.接收频率可调范围
-        Channel_Freq_Write(3376, CDbl(TextBox接收频率.Text))
+        Channel_Freq_Write(C_FRAddress, CDbl(TextBox接收频率.Text))
         '2.发射频率可调范围
-        Channel_Freq_Write(3380, CDbl(TextBox发射频率.Text))
+        Channel_Freq_Write(C_FRAddress + 4, CDbl(TextBox发射频率.Text))
         '3.接收CTC/DCS
-        CTCSS_DCS_Freq_Write(&HD38, ComboBox亚音频解码.Text)
+        CTCSS_DCS_Freq_Write(C_FRAddress + 8, ComboBox亚音频解码.Text)
         '4.发射CTCSS/DCS
-        CTCSS_DCS_Freq_Write(&HD3A, ComboBox亚音频编码.Text)
+        CTCSS_DCS_Freq_Write(C_FRAddress + 10, ComboBox亚音频编码.Text)
 
         ' Bytes 0xD30-0xD3F use the same layout as a channel record and sit right before channel 0
         ' at 0xD40: receive frequency at +0, transmit at +4, tones at +8 and +10, flag bytes at
         ' +12 and +13. In byte 3388 the fields sit at bits 0-1, 2-3, 4, 5-6 and 7. Each
         ' SelectedIndex must fit its field, because += on a Byte throws OverflowException once the
         ' sum passes 255, and CByte(-1) throws when nothing is selected.
-        Channel_Data_Byte(3388) = CByte(ComboBox繁忙禁发.SelectedIndex)
-        Channel_Data_Byte(3388) += ComboBox宽窄带.SelectedIndex << 2
+        Channel_Data_Byte(C_FRAddress + 12) = CByte(ComboBox繁忙禁发.SelectedIndex)
+        Channel_Data_Byte(C_FRAddress + 12) += ComboBox宽窄带.SelectedIndex << 2
 
-        Channel_Data_Byte(3388) += ComboBox扫描添加.SelectedIndex << 4
-        Channel_Data_Byte(3388) += ComboBox发射功率.SelectedIndex << 5
-        Channel_Data_Byte(3388) += ComboBoxDTMF.SelectedIndex << 7
-        Channel_Data_Byte(3389) = CByte(ComboBox倒频.SelectedIndex << 5)
-        Channel_Data_Byte(3389) += ComboBox差频方向.SelectedIndex << 3
+        Channel_Data_Byte(C_FRAddress + 12) += ComboBox扫描添加.SelectedIndex << 4
+        Channel_Data_Byte(C_FRAddress + 12) += ComboBox发射功率.SelectedIndex << 5
+        Channel_Data_Byte(C_FRAddress + 12) += ComboBoxDTMF.SelectedIndex << 7
+        Channel_Data_Byte(C_FRAddress + 13) = CByte(ComboBox倒频.SelectedIndex << 5)
+        Channel_Data_Byte(C_FRAddress + 13) += ComboBox差频方向.SelectedIndex << 3
 
         '差频值
-        SFT_Freq_Write(3256, CDbl(TextBox差频值.Text))
+        SFT_Freq_Write(C_OFFSETAddress, CDbl(TextBox差频值.Text))
 
         ' Channel i has its 16-byte record at 0xD40 + i*16 and its 8-byte name at 0x19C0 + i*8.
         ' Records reach the name area at channel 200, and CHSUM is also stored as one byte at
@@ -104,32 +104,32 @@ Partial Public Class Form1
             If F_None Then
                 '擦除DB
                 For j = 0 To 15
-                    Channel_Data_Byte(i * 16 + &HD40 + j) = 255
+                    Channel_Data_Byte(i * 16 + C_CHAddress + j) = 255
                 Next
                 ' An empty row is marked deleted in both status tables, 0xCE0 and 0xD00.
-                CHStatus_Write(i, "删除", &HCE0)
-                CHStatus_Write(i, "删除", &HD00)
+                CHStatus_Write(i, "删除", C_CHSaveTabAddress)
+                CHStatus_Write(i, "删除", C_CHScanAddTabAddress)
             Else
 
                 '接收频率
-                Channel_Freq_Write(i * 16 + &HD40, CDbl(DataGridView1.Item("Column接收频率", i).Value))
+                Channel_Freq_Write(i * 16 + C_CHAddress, CDbl(DataGridView1.Item("Column接收频率", i).Value))
                 '发射频率
-                Channel_Freq_Write(i * 16 + &HD40 + 4, CDbl(DataGridView1.Item("Column发射频率", i).Value))
+                Channel_Freq_Write(i * 16 + C_CHAddress + 4, CDbl(DataGridView1.Item("Column发射频率", i).Value))
                 '接收CTC/DCS
-                CTCSS_DCS_Freq_Write(i * 16 + &HD40 + 8, DataGridView1.Item("Column亚音频解码", i).Value)
+                CTCSS_DCS_Freq_Write(i * 16 + C_CHAddress + 8, DataGridView1.Item("Column亚音频解码", i).Value)
                 '发射CTCSS/DCS
-                CTCSS_DCS_Freq_Write(i * 16 + &HD40 + 10, DataGridView1.Item("Column亚音频编码", i).Value)
+                CTCSS_DCS_Freq_Write(i * 16 + C_CHAddress + 10, DataGridView1.Item("Column亚音频编码", i).Value)
                 ' This uses the same bit layout as byte 3388. IndexOf returns -1 for a cell value
                 ' that is not among the column's items, and the conversion then throws, so every
                 ' cell must hold one of the listed items.
-                Channel_Data_Byte(i * 16 + &HD40 + 12) = CByte(Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", i).Value))
-                Channel_Data_Byte(i * 16 + &HD40 + 12) += Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", i).Value) << 2
-                Channel_Data_Byte(i * 16 + &HD40 + 12) += Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value) << 4
-                Channel_Data_Byte(i * 16 + &HD40 + 12) += Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", i).Value) << 5
-                Channel_Data_Byte(i * 16 + &HD40 + 12) += ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", i).Value) << 7
-                Channel_Data_Byte(i * 16 + &HD40 + 13) = CByte(Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", i).Value) << 5)
+                Channel_Data_Byte(i * 16 + C_CHAddress + 12) = CByte(Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", i).Value))
+                Channel_Data_Byte(i * 16 + C_CHAddress + 12) += Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", i).Value) << 2
+                Channel_Data_Byte(i * 16 + C_CHAddress + 12) += Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value) << 4
+                Channel_Data_Byte(i * 16 + C_CHAddress + 12) += Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", i).Value) << 5
+                Channel_Data_Byte(i * 16 + C_CHAddress + 12) += ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", i).Value) << 7
+                Channel_Data_Byte(i * 16 + C_CHAddress + 13) = CByte(Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", i).Value) << 5)
                 '差频方向 分 "0" "+" "-" 
-                Channel_Data_Byte(i * 16 + &HD40 + 13) += Get_SFT_Flag(CDbl(DataGridView1.Item("Column接收频率", i).Value), CDbl(DataGridView1.Item("Column发射频率", i).Value)) << 3
+                Channel_Data_Byte(i * 16 + C_CHAddress + 13) += Get_SFT_Flag(CDbl(DataGridView1.Item("Column接收频率", i).Value), CDbl(DataGridView1.Item("Column发射频率", i).Value)) << 3
 
                 '通道名称
                 Try
@@ -145,21 +145,21 @@ Partial Public Class Form1
                 ' For example, "CH1" gives 3 mapped bytes followed by five 0xFF.
                 For j = 0 To 7
                     If j > CHnum Then
-                        Channel_Data_Byte(i * 8 + j + &H19C0) = &HFF
+                        Channel_Data_Byte(i * 8 + j + C_CHNameAddress) = &HFF
                     Else
-                        Channel_Data_Byte(i * 8 + j + &H19C0) = GetASCIINum(C_Ch(j))
+                        Channel_Data_Byte(i * 8 + j + C_CHNameAddress) = GetASCIINum(C_Ch(j))
                     End If
                 Next
 
                 '10.扫描组 扫描/添加
                 If Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", i).Value) Then
-                    CHStatus_Write(i, "添加", &HD00)
+                    CHStatus_Write(i, "添加", C_CHScanAddTabAddress)
                 Else
-                    CHStatus_Write(i, "删除", &HD00)
+                    CHStatus_Write(i, "删除", C_CHScanAddTabAddress)
                 End If
                 ' Every row with a frequency is marked in the 0xCE0 table whatever its scan
                 ' setting.
-                CHStatus_Write(i, "添加", &HCE0)
+                CHStatus_Write(i, "添加", C_CHSaveTabAddress)
             End If
 
         Next
@@ -282,7 +282,7 @@ Partial Public Class Form1
         Channel_Data_Byte(Max_freq_flag + 11) = &H20
 
         '确认密码
-        Pau_Channel_Data_Byte = &HAC
+        Pau_Channel_Data_Byte = C_ParrwordAddress
         ' Only the first three bytes of the confirmation text are stored, raw. Shorter text is
         ' padded with 0xFF.
         KEY = System.Text.Encoding.Default.GetBytes(TextBox确认新密码.Text.ToString)

@@ -464,17 +464,17 @@ Partial Public Class Form1
         F_RSR232_End = False '开始运行
         COM_Count = 0 '不发送脉冲
         Timer1.Enabled = True
-        RSR232Time = 300 '默认为300ms
+        RSR232Time = C_UART_TIMEOUT '默认为300ms
         Time_Count = 0 '默认为0
         ' Linear address divided into 16-byte steps: page 1, address 32 gives (256 + 32) / 16 =
         ' 18.
-        ChannelNo = (page * 256 + add) / 16  '通道编号计算公式
+        ChannelNo = (page * 256 + add) / C_UART_RWDATALength  '通道编号计算公式
         JianDouValue = 0 '初始化按键数
         RSR232Com = com
         RSR232Page = page
         RSR232Add = add
         ' Step size in bytes; Get_RSR232_Address advances the offset by this amount.
-        RSR232ByteJS = 16
+        RSR232ByteJS = C_UART_RWDATALength
         RSR232Stact = 0 '从握手开始
         Rsr232Received_JS = 1 '读取接收的字节数
 
@@ -485,7 +485,7 @@ Partial Public Class Form1
     End Sub
     Public Sub UART_Send_COM_START()
         SerialPort1.DiscardNull = True
-        Rsr232SendBuffe(0) = &HA3 '发送脉冲的速度,又高变低的速度为0XA3,又低变高为0XA5
+        Rsr232SendBuffe(0) = C_UART_COM_START '发送脉冲的速度,又高变低的速度为0XA3,又低变高为0XA5
         SerialPort1.Write(Rsr232SendBuffe, 0, 1) '发送的字节是什么，就发送对应的频率8-676: 如168.00000  11941176等
     End Sub
     Public Sub RSR232_OverTime_Exit()
@@ -493,9 +493,9 @@ Partial Public Class Form1
         ' Only the read (&H52) and write (&H55) commands have a prompt window to close; any other
         ' command code closes none.
         Select Case RSR232Com
-            Case &H52
+            Case C_UART_COM_READDATA
                 FormClose("读频提示框")
-            Case &H55
+            Case C_UART_COM_WRITEDATA
                 FormClose("写频提示框")
         End Select
 
@@ -503,7 +503,7 @@ Partial Public Class Form1
     Public Sub RSR232_Exit() '串口退出
         Timer1.Enabled = False '关闭定时器
         F_RSR232_End = False
-        RSR232Time = 300 '默认为300ms
+        RSR232Time = C_UART_TIMEOUT '默认为300ms
         Time_Count = 0 '默认为0
         RSR232Stact = 0
         RSR232Page = 0
@@ -536,7 +536,7 @@ Partial Public Class Form1
     ''' Sends a six-byte frame: command &amp;H53, page, offset, 1, CloseCom, then the checksum.
     ''' </summary>
     Public Sub RSR232_SendCom(ByVal CloseCom As Byte)
-        Rsr232SendBuffe(0) = &H53 '读设置
+        Rsr232SendBuffe(0) = C_UART_COM_CLOSE '读设置
         Rsr232SendBuffe(1) = RSR232Page '参数页
         Rsr232SendBuffe(2) = RSR232Add '参数起始地址
         Rsr232SendBuffe(3) = 1
@@ -590,9 +590,9 @@ Partial Public Class Form1
             End If
 
             Select Case RSR232Com
-                Case &H55
+                Case C_UART_COM_WRITEDATA
                     End_Address = 8208
-                Case &H52
+                Case C_UART_COM_READDATA
                     End_Address = 8208
             End Select
             ' 8208 is page 32, offset 16, so the block starting at 8192 (page 32, offset 0) is the

@@ -19,34 +19,34 @@ Partial Public Class Form1
             If F_ReadParrword = False Then
                 ' The working channel at 0xD30 uses the same record layout as each table entry: RX
                 ' at +0, TX at +4, decode tone at +8, encode tone at +0xA, flags at +0xC and +0xD.
-                TextBox接收频率.Text = CStr(Channel_Freq(&HD30))
-                TextBox发射频率.Text = CStr(Channel_Freq(&HD34))
-                ComboBox亚音频解码.Text = CStr(CTCSS_DCS_Freq(&HD38, ComboBox亚音频解码.Items(0)))
-                ComboBox亚音频编码.Text = CStr(CTCSS_DCS_Freq(&HD3A, ComboBox亚音频编码.Items(0)))
+                TextBox接收频率.Text = CStr(Channel_Freq(C_FRAddress))
+                TextBox发射频率.Text = CStr(Channel_Freq(C_FRAddress + 4))
+                ComboBox亚音频解码.Text = CStr(CTCSS_DCS_Freq(C_FRAddress + 8, ComboBox亚音频解码.Items(0)))
+                ComboBox亚音频编码.Text = CStr(CTCSS_DCS_Freq(C_FRAddress + &HA, ComboBox亚音频编码.Items(0)))
                 ' Masked values are used directly as SelectedIndex, so each combo must hold at
                 ' least as many items as the field can encode. A two-bit field needs 4 items,
                 ' otherwise the assignment throws.
-                ComboBox繁忙禁发.SelectedIndex = Channel_Data_Byte(&HD3C) And (Bit0 Or Bit1)
-                ComboBox宽窄带.SelectedIndex = (Channel_Data_Byte(&HD3C) And Bit2) >> 2
-                ComboBox扫描添加.SelectedIndex = (Channel_Data_Byte(&HD3C) And Bit4) >> 4
-                ComboBox发射功率.SelectedIndex = (Channel_Data_Byte(&HD3C) And Bit5) >> 5
-                ComboBoxDTMF.SelectedIndex = (Channel_Data_Byte(&HD3C) And Bit7) >> 7
-                ComboBox倒频.SelectedIndex = (Channel_Data_Byte(&HD3D) And Bit5) >> 5
-                ComboBox差频方向.SelectedIndex = (Channel_Data_Byte(&HD3D) And (Bit3 Or Bit4)) >> 3
-                TextBox差频值.Text = CStr(SFT_Freq(&HCB8))
+                ComboBox繁忙禁发.SelectedIndex = Channel_Data_Byte(C_FRAddress + &HC) And (Bit0 Or Bit1)
+                ComboBox宽窄带.SelectedIndex = (Channel_Data_Byte(C_FRAddress + &HC) And Bit2) >> 2
+                ComboBox扫描添加.SelectedIndex = (Channel_Data_Byte(C_FRAddress + &HC) And Bit4) >> 4
+                ComboBox发射功率.SelectedIndex = (Channel_Data_Byte(C_FRAddress + &HC) And Bit5) >> 5
+                ComboBoxDTMF.SelectedIndex = (Channel_Data_Byte(C_FRAddress + &HC) And Bit7) >> 7
+                ComboBox倒频.SelectedIndex = (Channel_Data_Byte(C_FRAddress + &HD) And Bit5) >> 5
+                ComboBox差频方向.SelectedIndex = (Channel_Data_Byte(C_FRAddress + &HD) And (Bit3 Or Bit4)) >> 3
+                TextBox差频值.Text = CStr(SFT_Freq(C_OFFSETAddress))
                 ' Channel A's record starts at 0xD40 + A*16, so channel 2 is at 0xD60. Its name
                 ' starts at 0x19C0 + A*8.
                 For A = 0 To CHSUM - 1
 
-                    DataGridView1.Item("Column接收频率", A).Value = Channel_Freq(A * &H10 + &HD40)
-                    DataGridView1.Item("Column发射频率", A).Value = Channel_Freq(A * &H10 + &HD40 + 4)
+                    DataGridView1.Item("Column接收频率", A).Value = Channel_Freq(A * &H10 + C_CHAddress)
+                    DataGridView1.Item("Column发射频率", A).Value = Channel_Freq(A * &H10 + C_CHAddress + 4)
                     F_None = False
                     ' A channel is shown as empty if its RX frequency text is "" or its status bit
                     ' at 0xCE0 is not set.
                     If "" = DataGridView1.Item("Column接收频率", A).Value Then
                         F_None = True
                     End If
-                    If CHStatus_Read(A, &HCE0) Then
+                    If CHStatus_Read(A, C_CHSaveTabAddress) Then
                     Else
                         F_None = True
                     End If
@@ -56,22 +56,22 @@ Partial Public Class Form1
                         ' A tone that is not already in the column's list is added first, because
                         ' a DataGridViewComboBoxCell raises DataError for a value outside its
                         ' Items.
-                        If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + &HD40 + 8, Column亚音频解码.Items.Item(0))) = False Then
-                            Column亚音频解码.Items.Add(CTCSS_DCS_Freq(A * &H10 + &HD40 + 8, Column亚音频解码.Items.Item(0)))
+                        If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + C_CHAddress + 8, Column亚音频解码.Items.Item(0))) = False Then
+                            Column亚音频解码.Items.Add(CTCSS_DCS_Freq(A * &H10 + C_CHAddress + 8, Column亚音频解码.Items.Item(0)))
                         End If
-                        DataGridView1.Item("Column亚音频解码", A).Value = CTCSS_DCS_Freq(A * &H10 + &HD40 + 8, Column亚音频解码.Items(0))
-                        If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + &HD40 + &HA, Column亚音频编码.Items.Item(0))) = False Then
-                            Column亚音频编码.Items.Add(CTCSS_DCS_Freq(A * &H10 + &HD40 + &HA, Column亚音频编码.Items.Item(0)))
+                        DataGridView1.Item("Column亚音频解码", A).Value = CTCSS_DCS_Freq(A * &H10 + C_CHAddress + 8, Column亚音频解码.Items(0))
+                        If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq(A * &H10 + C_CHAddress + &HA, Column亚音频编码.Items.Item(0))) = False Then
+                            Column亚音频编码.Items.Add(CTCSS_DCS_Freq(A * &H10 + C_CHAddress + &HA, Column亚音频编码.Items.Item(0)))
                         End If
-                        DataGridView1.Item("Column亚音频编码", A).Value = CTCSS_DCS_Freq(A * &H10 + &HD40 + &HA, Column亚音频编码.Items(0))
+                        DataGridView1.Item("Column亚音频编码", A).Value = CTCSS_DCS_Freq(A * &H10 + C_CHAddress + &HA, Column亚音频编码.Items(0))
                         ' Grid cells take the item text picked by the bit field, not the index.
-                        DataGridView1.Item("Column繁忙禁发", A).Value = Column繁忙禁发.Items(Channel_Data_Byte(A * &H10 + &HD40 + &HC) And (Bit0 Or Bit1))
-                        DataGridView1.Item("Column宽窄带", A).Value = Column宽窄带.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit2) >> 2)
-                        DataGridView1.Item("Column扫描添加", A).Value = Column扫描添加.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit4) >> 4)
-                        DataGridView1.Item("Column发射功率", A).Value = Column发射功率.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit5) >> 5)
-                        DataGridView1.Item("ColumnDTMF", A).Value = ColumnDTMF.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HC) And Bit7) >> 7)
-                        DataGridView1.Item("Column倒频", A).Value = Column倒频.Items((Channel_Data_Byte(A * &H10 + &HD40 + &HD) And Bit5) >> 5)
-                        DataGridView1.Item("Column信道别名", A).Value = Channel_Name(A * &H8 + &H19C0)
+                        DataGridView1.Item("Column繁忙禁发", A).Value = Column繁忙禁发.Items(Channel_Data_Byte(A * &H10 + C_CHAddress + &HC) And (Bit0 Or Bit1))
+                        DataGridView1.Item("Column宽窄带", A).Value = Column宽窄带.Items((Channel_Data_Byte(A * &H10 + C_CHAddress + &HC) And Bit2) >> 2)
+                        DataGridView1.Item("Column扫描添加", A).Value = Column扫描添加.Items((Channel_Data_Byte(A * &H10 + C_CHAddress + &HC) And Bit4) >> 4)
+                        DataGridView1.Item("Column发射功率", A).Value = Column发射功率.Items((Channel_Data_Byte(A * &H10 + C_CHAddress + &HC) And Bit5) >> 5)
+                        DataGridView1.Item("ColumnDTMF", A).Value = ColumnDTMF.Items((Channel_Data_Byte(A * &H10 + C_CHAddress + &HC) And Bit7) >> 7)
+                        DataGridView1.Item("Column倒频", A).Value = Column倒频.Items((Channel_Data_Byte(A * &H10 + C_CHAddress + &HD) And Bit5) >> 5)
+                        DataGridView1.Item("Column信道别名", A).Value = Channel_Name(A * &H8 + C_CHNameAddress)
                     End If
                 Next
                 ''''''''''addr=0xCD0   公共参数
@@ -160,7 +160,7 @@ Partial Public Class Form1
                 TextBox电子串号.Text = New String(System.Text.Encoding.Default.GetChars(SN))
 
             Else
-                ChNo = &HAC
+                ChNo = C_ParrwordAddress
                 Dim PRDW As Byte()
                 PRDW = New Byte(7) {}
                 ' The password is the three bytes at 0xAC.
@@ -284,12 +284,12 @@ Partial Public Class Form1
             ' After a finished read, the UI is filled only after the transfer state has been
             ' exited.
             Select Case RSR232Com
-                Case Asc("R") ''读数据
-                    RSR232_SendCom(0)
+                Case C_UART_COM_READDATA ''读数据
+                    RSR232_SendCom(C_UART_COM_NotChanged)
                     RSR232_OverTime_Exit()
                     Channel_Data_Read()
-                Case Asc("U") '写数据
-                    RSR232_SendCom(1)
+                Case C_UART_COM_WRITEDATA '写数据
+                    RSR232_SendCom(C_UART_COM_Restart)
                     RSR232_OverTime_Exit()
             End Select
         Else
@@ -324,7 +324,7 @@ Partial Public Class Form1
                     ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
                     SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString()
                     ' 300 ticks. The real time depends on Timer1.Interval.
-                    RSR232Time = 300
+                    RSR232Time = C_UART_TIMEOUT
                     ' A listed port that cannot be opened is passed over like one that does not
                     ' answer: the next timeout moves on.
                     Try
@@ -343,10 +343,10 @@ Partial Public Class Form1
                         ' JianDouValue must lie within the progress bar's Minimum and Maximum, or
                         ' setting Value throws. "D4" pads to four digits: 37 shows as "0037".
                         Select Case RSR232Com
-                            Case Asc("R") ''读数据
+                            Case C_UART_COM_READDATA ''读数据
                                 读频提示框.ProgressBar读频.Value = JianDouValue
                                 读频提示框.Label1.Text = "Byte:    " + String.Format("{0:D4}", JianDouValue)
-                            Case Asc("U") '写数据
+                            Case C_UART_COM_WRITEDATA '写数据
                                 写频提示框.ProgressBar写频.Value = JianDouValue
                                 写频提示框.Label1.Text = "Byte:    " + String.Format("{0:D4}", JianDouValue)
                         End Select

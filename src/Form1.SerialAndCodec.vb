@@ -22,8 +22,8 @@ Partial Public Class Form1
                     ' After A2, the three password bytes and a Get_XOR byte are sent and an
                     ' 18-byte reply is awaited. After A1, the state stays 0, one byte is awaited
                     ' and UART_Send_COM_START is called again.
-                    If Rsr232ReceivedBuffe(0) = &HA2 Then
-                        RSR232Time = 300
+                    If Rsr232ReceivedBuffe(0) = C_UART_COM_TURE Then
+                        RSR232Time = C_UART_TIMEOUT
                         RSR232Stact = 1
                         Rsr232Received_JS = 18
                         SerialPort1.DiscardNull = True
@@ -32,7 +32,7 @@ Partial Public Class Form1
                         Rsr232SendBuffe(2) = Parrword_Byte_Tab(2)
                         Rsr232SendBuffe(3) = Get_XOR(Rsr232SendBuffe, 3)
                         SerialPort1.Write(Rsr232SendBuffe, 0, 4)
-                    ElseIf Rsr232ReceivedBuffe(0) = &HA1 Then
+                    ElseIf Rsr232ReceivedBuffe(0) = C_UART_COM_ERROR Then
                         Rsr232Received_JS = 1
                         UART_Send_COM_START()
                     End If
@@ -41,7 +41,7 @@ Partial Public Class Form1
                     TempXOR = Get_XOR(Rsr232ReceivedBuffe, Rsr232Received_JS - 1)
                     ' S has not been assigned yet and is 0, so only the first byte of the 18-byte
                     ' reply decides whether the password was accepted.
-                    If Rsr232ReceivedBuffe(S) <> &HA2 Then
+                    If Rsr232ReceivedBuffe(S) <> C_UART_COM_TURE Then
                         Tempb = True
                     Else
                         Tempb = False
@@ -56,7 +56,7 @@ Partial Public Class Form1
                         End Select
                         RSR232_OverTime_Exit()
                     Else
-                        RSR232Time = 300
+                        RSR232Time = C_UART_TIMEOUT
                         RSR232Stact = 2
                         ' DiscardNull drops 0x00 bytes as they arrive. It is on only for the
                         ' password reply and must be off from here on, because channel data
@@ -68,7 +68,7 @@ Partial Public Class Form1
                         Rsr232SendBuffe(3) = RSR232ByteJS
                         JianDouValue = JianDouValue + RSR232ByteJS
                         Select Case RSR232Com
-                            Case &H55
+                            Case C_UART_COM_WRITEDATA
                                 Rsr232Received_JS = 1
                                 For S = 0 To Rsr232SendBuffe(3) - 1
                                     Rsr232SendBuffe(S + 4) = Channel_Data_Byte(Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2) + S)
@@ -78,7 +78,7 @@ Partial Public Class Form1
                                 Rsr232SendBuffe(Rsr232SendBuffe(3) + 4) = Get_XOR(Rsr232SendBuffe, Rsr232SendBuffe(3) + 4)
                                 SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
                                 Get_RSR232_Address()
-                            Case &H52
+                            Case C_UART_COM_READDATA
                                 Rsr232Received_JS = 1
                                 Rsr232SendBuffe(4) = Get_XOR(Rsr232SendBuffe, 4)
                                 SerialPort1.Write(Rsr232SendBuffe, 0, 5)
@@ -88,10 +88,10 @@ Partial Public Class Form1
                 Case 2
                     SerialPort1.DiscardNull = False
                     Select Case RSR232Com
-                        Case &H55
+                        Case C_UART_COM_WRITEDATA
                             Select Case Rsr232ReceivedBuffe(0)
-                                Case &HA2
-                                    RSR232Time = 300
+                                Case C_UART_COM_TURE
+                                    RSR232Time = C_UART_TIMEOUT
                                     JianDouValue = JianDouValue + RSR232ByteJS
                                     SerialPort1.DiscardNull = False
                                     Rsr232Received_JS = 1
@@ -113,22 +113,22 @@ Partial Public Class Form1
                                     ' the frame 6 bytes instead of RSR232ByteJS + 5. For example,
                                     ' with CHSUM = 128 the last start checked is &HD40 + 127 * 16
                                     ' = &H1530.
-                                    If (Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2)) >= &HD40 Then
-                                        If (Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2)) <= (&HD40 + (CHSUM - 1) * 16) Then
+                                    If (Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2)) >= C_CHAddress Then
+                                        If (Rsr232SendBuffe(1) * 256 + Rsr232SendBuffe(2)) <= (C_CHAddress + (CHSUM - 1) * 16) Then
                                             If System.BitConverter.ToString(Rsr232SendBuffe, 4, 4) = "FF-FF-FF-FF" Then Rsr232SendBuffe(3) = 1
                                         End If
                                     End If
                                     Rsr232SendBuffe(Rsr232SendBuffe(3) + 4) = Get_XOR(Rsr232SendBuffe, Rsr232SendBuffe(3) + 4)
                                     SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
-                                Case &HA1
+                                Case C_UART_COM_ERROR
                                     ' A1 resends the previous frame unchanged, including a
                                     ' shortened one.
                                     SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
                             End Select
-                        Case &H52
+                        Case C_UART_COM_READDATA
                             Select Case Rsr232ReceivedBuffe(0)
                                 Case &H55
-                                    RSR232Time = 300
+                                    RSR232Time = C_UART_TIMEOUT
                                     ' A read reply arrives in two steps: first the leading 55 byte
                                     ' alone, then RSR232ByteJS + 4 more bytes placed after it.
                                     ' Page, address, count and data then sit at indexes 1, 2, 3
@@ -154,7 +154,7 @@ Partial Public Class Form1
                                         Rsr232SendBuffe(4) = Get_XOR(Rsr232SendBuffe, 4)
                                         SerialPort1.Write(Rsr232SendBuffe, 0, 5)
                                     End If
-                                Case &HA1
+                                Case C_UART_COM_ERROR
                                     SerialPort1.Write(Rsr232SendBuffe, 0, 5)
                             End Select
                     End Select

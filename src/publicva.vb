@@ -4,9 +4,6 @@ Module publicva
     Public Const C_UART_COM_START As Integer = &HA3
     Public Const C_UART_COM_TURE As Integer = &HA2
     Public Const C_UART_COM_ERROR As Integer = &HA1
-    ''' <summary>
-    ''' &amp;H55 is 85, the command value passed literally to RSR232_Start when writing.
-    ''' </summary>
     Public Const C_UART_COM_WRITEDATA As Integer = &H55S
     Public Const C_UART_COM_READDATA As Integer = &H52S
     Public Const C_UART_COM_CLOSE As Integer = &H53S

@@ -49,16 +49,16 @@ Public Class 写频提示框
         Form1.Channel_Data_Write()      '处理数据，准备发送
         If publicva.F_Debugging Then
             ' The first address &H80 gives page 0 and address 128.
-            Form1.RSR232_Start(85, publicva.Debug_I2CAddress_TAB(0) \ 256, publicva.Debug_I2CAddress_TAB(0) Mod 256) '启动写频
-            Me.ProgressBar写频.Maximum = UBound(publicva.Debug_I2CAddress_TAB) * 16
+            Form1.RSR232_Start(C_UART_COM_WRITEDATA, publicva.Debug_I2CAddress_TAB(0) \ 256, publicva.Debug_I2CAddress_TAB(0) Mod 256) '启动写频
+            Me.ProgressBar写频.Maximum = UBound(publicva.Debug_I2CAddress_TAB) * C_UART_RWDATALength
         ElseIf publicva.F_Debugging_Type Then
-            Form1.RSR232_Start(85, 0, 0)  '启动写频
+            Form1.RSR232_Start(C_UART_COM_WRITEDATA, 0, 0)  '启动写频
             Me.ProgressBar写频.Maximum = publicva.C_DataTABSum
         ElseIf publicva.F_WriteParrword Then
-            Form1.RSR232_Start(85, publicva.Parrword_I2CAddress_TAB(0) \ 256, publicva.Parrword_I2CAddress_TAB(0) Mod 256)  '启动写频之前先把密码写完再进行写频
-            Me.ProgressBar写频.Maximum = UBound(publicva.Parrword_I2CAddress_TAB) * 16
+            Form1.RSR232_Start(C_UART_COM_WRITEDATA, publicva.Parrword_I2CAddress_TAB(0) \ 256, publicva.Parrword_I2CAddress_TAB(0) Mod 256)  '启动写频之前先把密码写完再进行写频
+            Me.ProgressBar写频.Maximum = UBound(publicva.Parrword_I2CAddress_TAB) * C_UART_RWDATALength
         Else
-            Form1.RSR232_Start(85, 0, 32)
+            Form1.RSR232_Start(C_UART_COM_WRITEDATA, 0, 32)
             publicva.F_ReadSerialNo = True
             ' This path uses a fixed maximum instead of an address-table length.
             Me.ProgressBar写频.Maximum = 5400

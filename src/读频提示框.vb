@@ -43,14 +43,14 @@ Public Class 读频提示框
         If F_Debugging Then
             ' The 16-bit start address is sent as high and low byte, e.g. 300 becomes 1 and 44.
             ' The bar maximum is the last table index times 16.
-            Form1.RSR232_Start(82, Debug_I2CAddress_TAB(0) \ 256, Debug_I2CAddress_TAB(0) Mod 256)
-            Me.ProgressBar读频.Maximum = UBound(Debug_I2CAddress_TAB) * 16
+            Form1.RSR232_Start(C_UART_COM_READDATA, Debug_I2CAddress_TAB(0) \ 256, Debug_I2CAddress_TAB(0) Mod 256)
+            Me.ProgressBar读频.Maximum = UBound(Debug_I2CAddress_TAB) * C_UART_RWDATALength
         ElseIf F_ReadParrword Then
-            Form1.RSR232_Start(82, Parrword_I2CAddress_TAB(0) \ 256, Parrword_I2CAddress_TAB(0) Mod 256)
-            Me.ProgressBar读频.Maximum = UBound(Parrword_I2CAddress_TAB) * 16
+            Form1.RSR232_Start(C_UART_COM_READDATA, Parrword_I2CAddress_TAB(0) \ 256, Parrword_I2CAddress_TAB(0) Mod 256)
+            Me.ProgressBar读频.Maximum = UBound(Parrword_I2CAddress_TAB) * C_UART_RWDATALength
         Else
             F_ReadSerialNo = True
-            Form1.RSR232_Start(82, 0, 32)
+            Form1.RSR232_Start(C_UART_COM_READDATA, 0, 32)
             Me.ProgressBar读频.Maximum = 5400
         End If
 
