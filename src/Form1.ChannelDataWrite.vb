@@ -14,19 +14,15 @@ Partial Public Class Form1
         Dim C_Ch(5) As Byte
         Dim CHnum As Integer
 
-        Dim Phone_num As Byte()
         Dim KEY As Byte()
-        Dim index As Integer
         Dim Model_Name As String
         Dim Model_Bytes As Byte()
         Dim DDD(,) As Integer
         Dim D_ZheLiao(,), D_kuan(,), D_zhai(,) As Integer
         Dim OldTAB() As Byte
         Dim Pau_Channel_Data_Byte As Integer
-        Dim Max_freq_flag As Integer
         Dim data_kp As Byte()
         Dim NAME_data As Byte()
-        Dim Max_C_D0 As Integer
         Dim STR_TAB(,) As String
         Dim Desense_Tab(,), Text_Tab(,), Menu_Name_Tab(,) As String
         Dim Desense_Addr, Text_Addr, Name_Addr, Menu_Name_Addr As Integer
@@ -36,10 +32,6 @@ Partial Public Class Form1
         Dim Music_Addr1, Music_Addr2, Music_Addr3, Music_Addr4, Music_Addr5, Music_Addr6 As Integer
         Dim Music_Addr7, Music_Addr8, Music_Addr9, Music_Addr10, Music_Addr11 As Integer
         Dim Scale_Addr, Song_Addr1, Song_Addr2, Song_Addr3 As Integer
-
-        KEY = New Byte(15) {}
-        i = 0
-        Pau_Channel_Data_Byte = 0
 
         Dim Music1 As String = "1|0"
         Dim Music2 As String = "6|0"
@@ -224,28 +216,27 @@ Partial Public Class Form1
         Pau_Channel_Data_Byte = &HC20
         ' An empty text gives an empty array whose UBound is -1, so all six bytes become 0xFF.
         ' Bytes beyond the sixth are dropped.
-        C_Ch = System.Text.Encoding.Default.GetBytes(TextBox开机显示2.Text.ToString)
+        C_Ch = System.Text.Encoding.Default.GetBytes(TextBox开机显示2.Text)
         For i = 0 To 5
             If i > UBound(C_Ch) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = GetASCIINum(C_Ch(i))
         Next
         '"开机显示1"
         Pau_Channel_Data_Byte = &HC28
-        C_Ch = System.Text.Encoding.Default.GetBytes(TextBox开机显示1.Text.ToString)
+        C_Ch = System.Text.Encoding.Default.GetBytes(TextBox开机显示1.Text)
         For i = 0 To 5
             If i > UBound(C_Ch) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = GetASCIINum(C_Ch(i))
         Next
         '"PTTID"
         Pau_Channel_Data_Byte = &HC50
         ' There are 16 positions, each mapped through GetDTMFNum rather than GetASCIINum.
-        C_Ch = System.Text.Encoding.Default.GetBytes(TextBoxPTTID.Text.ToString)
+        C_Ch = System.Text.Encoding.Default.GetBytes(TextBoxPTTID.Text)
         For i = 0 To 15
             If i > UBound(C_Ch) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = GetDTMFNum(C_Ch(i))
         Next
         '"电子串号"
         Pau_Channel_Data_Byte = &H28
-        ReDim Phone_num(7)
         ' The serial bytes are copied raw, without GetASCIINum, into 8 bytes at 0x28.
-        KEY = System.Text.Encoding.Default.GetBytes(TextBox电子串号.Text.ToString)
+        KEY = System.Text.Encoding.Default.GetBytes(TextBox电子串号.Text)
         For i = 0 To 7
             If i > UBound(KEY) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = KEY(i)
         Next
@@ -267,25 +258,24 @@ Partial Public Class Form1
         Channel_Freq_Write(Pau_Channel_Data_Byte + 4, CDbl(TextBoxMinFreqRang.Text))
         '边带宽度
         Pau_Channel_Data_Byte = &H90
-        Max_freq_flag = Pau_Channel_Data_Byte
-        Channel_Data_Byte(Max_freq_flag) = &H50
-        Channel_Data_Byte(Max_freq_flag + 1) = &H80
-        Channel_Data_Byte(Max_freq_flag + 2) = &HF8
-        Channel_Data_Byte(Max_freq_flag + 3) = &H66
-        Channel_Data_Byte(Max_freq_flag + 4) = &H17
-        Channel_Data_Byte(Max_freq_flag + 5) = &HC0
-        Channel_Data_Byte(Max_freq_flag + 6) = &H0
-        Channel_Data_Byte(Max_freq_flag + 7) = &H4
-        Channel_Data_Byte(Max_freq_flag + 8) = &H0
-        Channel_Data_Byte(Max_freq_flag + 9) = &H0
-        Channel_Data_Byte(Max_freq_flag + 10) = &H0
-        Channel_Data_Byte(Max_freq_flag + 11) = &H20
+        Channel_Data_Byte(Pau_Channel_Data_Byte) = &H50
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = &H80
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = &HF8
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = &H66
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = &H17
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = &HC0
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = &H0
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) = &H4
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) = &H0
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 9) = &H0
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 10) = &H0
+        Channel_Data_Byte(Pau_Channel_Data_Byte + 11) = &H20
 
         '确认密码
         Pau_Channel_Data_Byte = C_ParrwordAddress
         ' Only the first three bytes of the confirmation text are stored, raw. Shorter text is
         ' padded with 0xFF.
-        KEY = System.Text.Encoding.Default.GetBytes(TextBox确认新密码.Text.ToString)
+        KEY = System.Text.Encoding.Default.GetBytes(TextBox确认新密码.Text)
         For i = 0 To 2
             If i > UBound(KEY) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = KEY(i)
         Next
@@ -680,7 +670,6 @@ Partial Public Class Form1
 
         '按键表
         Pau_Channel_Data_Byte = &H400
-        index = Pau_Channel_Data_Byte
         ReDim OldTAB(19)
         OldTAB(0) = &H10
         OldTAB(1) = &H12
@@ -705,7 +694,7 @@ Partial Public Class Form1
 
         data_kp = OldTAB
         For i = 0 To (UBound(data_kp))
-            Channel_Data_Byte(index + i) = data_kp(i)
+            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = data_kp(i)
         Next
 
         '静噪等级
@@ -933,10 +922,9 @@ Partial Public Class Form1
         Pau_Channel_Data_Byte = &H750
 
         ' 0x750 holds the name table size minus 2, which is 34.
-        Max_C_D0 = Pau_Channel_Data_Byte
 
         '---------------------------------------------------------菜单 FLAG表
-        Channel_Data_Byte(Max_C_D0) = UBound(NAME_data) + 1 - 2
+        Channel_Data_Byte(Pau_Channel_Data_Byte) = UBound(NAME_data) + 1 - 2
         Pau_Channel_Data_Byte = &H751
 
         ' CHSUM is stored in one byte.
@@ -1138,8 +1126,6 @@ Partial Public Class Form1
             Channel_Data_Byte(Song_Addr3 + 1 + i * 2) = Temp_TAB(i * 2 + 1)
         Next
 
-        Pau_Channel_Data_Byte = &HB00
-        Pau_Channel_Data_Byte = &HB80
     End Sub
 
 End Class

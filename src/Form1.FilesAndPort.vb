@@ -363,11 +363,11 @@ Partial Public Class Form1
             Config_File.WriteLine(ComboBox特殊码延时.SelectedIndex)
             Config_File.WriteLine(ComboBox数码间隔时间.SelectedIndex)
             Config_File.WriteLine(ComboBox数码延时时间.SelectedIndex)
-            Config_File.WriteLine(TextBox开机显示2.Text.ToString)
-            Config_File.WriteLine(TextBox开机显示1.Text.ToString)
-            Config_File.WriteLine(TextBoxPTTID.Text.ToString)
+            Config_File.WriteLine(TextBox开机显示2.Text)
+            Config_File.WriteLine(TextBox开机显示1.Text)
+            Config_File.WriteLine(TextBoxPTTID.Text)
 
-            Config_File.WriteLine(TextBox电子串号.Text.ToString)
+            Config_File.WriteLine(TextBox电子串号.Text)
 
             Config_File.WriteLine(TextBoxMaxFreqRang.Text)
 

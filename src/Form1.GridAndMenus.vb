@@ -22,7 +22,7 @@ Partial Public Class Form1
         DataGridView1.Item("Column倒频", Row_No).Value = Column倒频.Items.Item(0)
         ' Alias is the 1-based row number padded to three digits: row index 4 gives "CH.005", row
         ' index 999 gives "CH.1000".
-        DataGridView1.Item("Column信道别名", Row_No).Value = "CH." + String.Format("{0:000}", (Row_No + 1)).ToString
+        DataGridView1.Item("Column信道别名", Row_No).Value = "CH." + String.Format("{0:000}", (Row_No + 1))
     End Sub '信道重置
 
     '************Data_GridView1************
@@ -112,14 +112,10 @@ Partial Public Class Form1
 
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         If DataGridView1.CurrentCell.ColumnIndex < 2 Then
-            Dim tb As New DataGridViewTextBoxEditingControl
-            tb = e.Control
-            tb = e.Control
+            Dim tb As DataGridViewTextBoxEditingControl = e.Control
             RemoveHandler tb.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb.KeyPress, AddressOf Cells_KeyPress
         ElseIf DataGridView1.CurrentCell.ColumnIndex = 2 Or DataGridView1.CurrentCell.ColumnIndex = 3 Then
-            EditCellComboBox = New DataGridViewComboBoxEditingControl
-            EditCellComboBox = e.Control
             EditCellComboBox = e.Control
             ' DropDown lets a tone code be typed as well as picked, up to 5 characters.
             EditCellComboBox.DropDownStyle = ComboBoxStyle.DropDown
@@ -128,9 +124,7 @@ Partial Public Class Form1
             RemoveHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
             AddHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf DataGridView1.CurrentCell.ColumnIndex = 10 Then
-            Dim tb2 As New DataGridViewTextBoxEditingControl
-            tb2 = e.Control
-            tb2 = e.Control
+            Dim tb2 As DataGridViewTextBoxEditingControl = e.Control
             ' Alias text is forced to upper case while it is typed.
             tb2.CharacterCasing = CharacterCasing.Upper
             F_KeyPress = False
@@ -152,11 +146,9 @@ Partial Public Class Form1
                 ' but still sets the flag.
                 If F_KeyPress Then
                 Else
-                    Dim lag As String
-                    lag = Language
-                    If lag = "en" Then
+                    If Language = "en" Then
                         MsgBox("Please enter the numbers and letters, special symbols + - * /?.", MsgBoxStyle.Information, Type)
-                    ElseIf lag = "zh-CHS" Then
+                    ElseIf Language = "zh-CHS" Then
                         MsgBox("请输入数字和字母,特殊符号+-*/?.", MsgBoxStyle.Information, Type)
                     End If
                     F_KeyPress = True
@@ -273,7 +265,7 @@ Partial Public Class Form1
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
         ' The port name is applied only when the mouse leaves the box. SerialPort refuses a
         ' PortName change while the port is open.
-        SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+        SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
     End Sub 'CreateObject Listbox-SerialPort1.PortName配置
 
     '****Group-Terminal****

@@ -11,8 +11,6 @@ Partial Public Class Form1
     ''' Walks the control tree and reapplies the localized resources to each child by its Name.
     ''' </summary>
     Private Shared Sub ApplyResouce(ByVal control As System.Windows.Forms.Control, ByVal res As System.ComponentModel.ComponentResourceManager)
-        Dim itemIndex As Integer = 0
-
         For Each ctl As System.Windows.Forms.Control In control.Controls
             res.ApplyResources(ctl, ctl.Name)
 
@@ -229,10 +227,7 @@ Partial Public Class Form1
             Else
                 ComboBox差频方向.SelectedIndex = 1
             End If
-            Dim SFTFreq_Temp As Double
-            SFTFreq_Temp = Math.Abs(TX_Freq - RX_Freq)
-
-            TextBox差频值.Text = String.Format("{0:000.00000}", SFTFreq_Temp)
+            TextBox差频值.Text = String.Format("{0:000.00000}", Math.Abs(TX_Freq - RX_Freq))
 
         End If
     End Sub
@@ -492,11 +487,6 @@ Partial Public Class Form1
 
             ' An out-of-range number leaves the cell and both lists unchanged.
             If SubToneTxT > 254.1 Or SubToneTxT < 63 Then
-
-
-                SubToneStr = Column亚音频解码.Items(0)
-
-
                 Exit Sub
             End If
             ' Numbers are normalized to one decimal, e.g. 88.5 gives "88.5" and 100 gives "100.0".
@@ -552,7 +542,7 @@ Partial Public Class Form1
 
         Dim SubToneTxT As Double
         Dim SubToneStr As String
-        SubToneStr = CStr(ComboBox亚音频解码.Text)
+        SubToneStr = ComboBox亚音频解码.Text
         If SubToneStr.Length > 0 AndAlso SubToneStr.Substring(0, 1) = "D" Then
             If SubToneStr.Length <> 5 Then
                 ComboBox亚音频解码.Text = CStr(ComboBox亚音频解码.Items(0))

@@ -10,11 +10,7 @@ Partial Public Class Form1
     ''' password view shows only the stored password. The debug view shows calibration values.
     ''' </summary>
     Sub Channel_Data_Read()
-        Dim ChNo, A, x As Integer
-        Dim buffer1(15) As Byte
-        A = 0
-        x = 0
-        Dim freqbuf(5) As Byte
+        Dim ChNo, A As Integer
         If F_Debugging = False Then
             If F_ReadParrword = False Then
                 ' The working channel at 0xD30 uses the same record layout as each table entry: RX
@@ -172,12 +168,10 @@ Partial Public Class Form1
             End If
         Else
 
-            ChNo = &H10
             ChNo = &H80
             TextBoxMaxFreqRang.Text = CStr(Channel_Freq(ChNo))
             TextBoxMinFreqRang.Text = CStr(Channel_Freq(ChNo + 4))
 
-            ChNo = &H90
             ChNo = &HB0
             TextBox待机低压.Text = CStr(Channel_Data_Byte(ChNo))
             TextBox待机1级.Text = CStr(Channel_Data_Byte(ChNo + 1))
@@ -187,7 +181,6 @@ Partial Public Class Form1
             TextBox发射2级.Text = CStr(Channel_Data_Byte(ChNo + 5))
             TextBox发射最高电压.Text = CStr(Channel_Data_Byte(ChNo + 6))
 
-            ChNo = &HBA
             ChNo = &H260
             ' These are big-endian 16-bit values: bytes 0x12, 0x34 give 4660.
             TextBox低频率.Text = CStr(Channel_Data_Byte(ChNo) * 256 + Channel_Data_Byte(ChNo + 1))
@@ -208,8 +201,6 @@ Partial Public Class Form1
             ChNo = &H270
             TextBox晶体偏差.Text = CStr(Channel_Data_Byte(ChNo))
 
-            ChNo = &H50
-            ChNo = &H280
             ChNo = &H360
             Dim tempdata As Integer
             ' This reads bytes 0x381 and 0x382. The upper 9 bits of the 16-bit value are the open
@@ -226,13 +217,11 @@ Partial Public Class Form1
             TextBox窄带开启阀值.Text = CStr(tempdata >> 7)
             TextBox窄带关闭阀值.Text = CStr(tempdata And &H7F)
 
-            ChNo = &H400
             ChNo = &H420
             ' Squelch levels are stored as 137 minus the shown value: a byte of 100 shows as 37.
             TextBox调试静噪等级1级.Text = CStr(137 - Channel_Data_Byte(ChNo + 1))
             TextBox调试静噪等级9级.Text = CStr(137 - Channel_Data_Byte(ChNo + 9))
 
-            ChNo = &H440
             ChNo = &H460
             TextBox调试VOX等级1级.Text = CStr(Channel_Data_Byte(ChNo + 0))
             TextBox调试VOX等级9级.Text = CStr(Channel_Data_Byte(ChNo + 8))
@@ -257,20 +246,6 @@ Partial Public Class Form1
             TextBox窄1750幅度.Text = CStr(Channel_Data_Byte(ChNo + 4))
             TextBox窄4095MHZ频偏.Text = CStr(Channel_Data_Byte(ChNo + 5))
             TextBox窄4550MHZ频偏.Text = CStr(Channel_Data_Byte(ChNo + 6))
-
-            ChNo = &H500
-            ChNo = &H600
-            ChNo = &H700
-            ChNo = &H730
-            ChNo = &H731
-            ChNo = &H740
-            ChNo = &H780
-            ChNo = &H900
-            ChNo = &H980
-            ChNo = &H988
-            ChNo = &H990
-            ChNo = &HB00
-            ChNo = &HB80
 
         End If
     End Sub
@@ -322,7 +297,7 @@ Partial Public Class Form1
                     End If
                     COMToolStripMenuItem.ComboBox.SelectedIndex = COM_SelectIndex
                     ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-                    SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString()
+                    SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
                     ' 300 ticks. The real time depends on Timer1.Interval.
                     RSR232Time = C_UART_TIMEOUT
                     ' A listed port that cannot be opened is passed over like one that does not
@@ -369,8 +344,7 @@ Partial Public Class Form1
     ''' the dialog closes.
     ''' </summary>
     Public Sub CloseForm(ByVal name As String)
-        Dim strTemp As String = name
-        Select Case strTemp
+        Select Case name
             Case "读频提示框"
                 My.Forms.读频提示框.Button1.Enabled = True
                 My.Forms.读频提示框.ProgressBar读频.Value = 0

@@ -219,7 +219,6 @@ Partial Public Class Form1
     End Function
     Function Channel_Name(ByVal Address As Integer)
         Dim Tempi As Integer
-        Dim Temp_TAB(5) As Byte
         Dim Temp_string As String
         Temp_string = ""
         For Tempi = 0 To 5
@@ -296,7 +295,6 @@ Partial Public Class Form1
     Sub CTCSS_DCS_Freq_Write(ByVal Address As Integer, ByVal Temp_string As String)
         Dim Temp_Value As UInt32
         Dim Temp_TAB() As Byte
-        Dim Tempi As Integer
         If IsNumeric(Temp_string) Then
             ' The tone is stored big-endian as ten times its value, rounded by CUInt: 88.5 becomes
             ' 885, bytes 03 75.
@@ -305,15 +303,15 @@ Partial Public Class Form1
             Channel_Data_Byte(Address + 0) = Temp_TAB(1)
             Channel_Data_Byte(Address + 1) = Temp_TAB(0)
         Else
-            If "D" = Temp_string.ToString.Substring(0, 1) Then
+            If "D" = Temp_string.Substring(0, 1) Then
                 ' The three digits are read as octal, so D023 gives 19, stored as 00 13. A code
                 ' fits 9 bits, so the first byte is at most 1. Adding &H28 for N, or &HA8 for any
                 ' other fifth character, therefore sets the flag bits without a carry. The string
                 ' must have at least five characters.
-                Temp_Value = CUInt(Temp_string.ToString.Substring(1, 3))
+                Temp_Value = CUInt(Temp_string.Substring(1, 3))
                 Channel_Data_Byte(Address + 1) = ((CLng("&H" & Hex("&O" & CStr(Temp_Value))) And &HFF&))
                 Channel_Data_Byte(Address + 0) = ((CLng("&H" & Hex("&O" & CStr(Temp_Value))) And &HFF00&) >> 8)
-                If "N" = Temp_string.ToString.Substring(4, 1) Then
+                If "N" = Temp_string.Substring(4, 1) Then
                     Channel_Data_Byte(Address + 0) = Channel_Data_Byte(Address + 0) + &H28
                 Else
                     Channel_Data_Byte(Address + 0) = Channel_Data_Byte(Address + 0) + &HA8
@@ -357,12 +355,12 @@ Partial Public Class Form1
         Else
             ' Encoding.Default is the system ANSI code page. Only the first three bytes are used
             ' and missing ones become &HFF, so an empty box gives FF FF FF.
-            Temp_b = System.Text.Encoding.Default.GetBytes(TextBox写频密码.Text.ToString)
+            Temp_b = System.Text.Encoding.Default.GetBytes(TextBox写频密码.Text)
             For S = 0 To 2
                 If S > UBound(Temp_b) Then
                     Parrword_Byte_Tab(S) = &HFF
                 Else
-                    Parrword_Byte_Tab(S) = CByte(Temp_b(S))
+                    Parrword_Byte_Tab(S) = Temp_b(S)
                 End If
             Next
         End If
@@ -378,14 +376,12 @@ Partial Public Class Form1
     End Function
     Function GetASCIIIndex(ByVal TEMP_String As String)
         Dim Tempi As Integer
-        Dim bytei As Byte
-        bytei = &HFF
         For Tempi = 0 To UBound(ASCII_TAB)
             If TEMP_String = ASCII_TAB(Tempi) Then
                 Return Tempi
             End If
         Next
-        Return bytei
+        Return &HFF
     End Function
 
     Function GetDTMFNum(ByVal Temp As Byte)
