@@ -20,7 +20,7 @@ Partial Public Class Form1
         Dim DDD(,) As Integer
         Dim D_ZheLiao(,), D_kuan(,), D_zhai(,) As Integer
         Dim OldTAB() As Byte
-        Dim Pau_Channel_Data_Byte As Integer
+        Dim Address As Integer
         Dim data_kp As Byte()
         Dim NAME_data As Byte()
         Dim STR_TAB(,) As String
@@ -157,193 +157,193 @@ Partial Public Class Form1
         Next
 
         '------------------------------------------------------------------  状态
-        Pau_Channel_Data_Byte = &HCD0
+        Address = &HCD0
 
         '06 自动关机
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = ComboBox自动关机.SelectedIndex
+        Channel_Data_Byte(Address) = ComboBox自动关机.SelectedIndex
         '07 静噪等级
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = ComboBox静噪等级.SelectedIndex
+        Channel_Data_Byte(Address + 1) = ComboBox静噪等级.SelectedIndex
         '08 声控增益
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = ComboBox声控增益.SelectedIndex
+        Channel_Data_Byte(Address + 2) = ComboBox声控增益.SelectedIndex
         '09 超时禁发TOT
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = ComboBox超时禁发.SelectedIndex
+        Channel_Data_Byte(Address + 3) = ComboBox超时禁发.SelectedIndex
         '10 声控延时VOX-DLY
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = ComboBox声控延时.SelectedIndex
+        Channel_Data_Byte(Address + 4) = ComboBox声控延时.SelectedIndex
         '11 优先信道
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = ComboBox优先信道.SelectedIndex
+        Channel_Data_Byte(Address + 5) = ComboBox优先信道.SelectedIndex
         '13 PTTID "消除尾音码" "PTTID发射"①0②BOT③END④BOTH
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = ComboBox消除尾音.SelectedIndex
+        Channel_Data_Byte(Address + 6) = ComboBox消除尾音.SelectedIndex
         ' Byte +6 packs ComboBox消除尾音 in bits 0-1, ComboBoxPTTID发射 in bits 2-3 and CheckBox侧音 at
         ' bit 4.
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) += ComboBoxPTTID发射.SelectedIndex << 2
+        Channel_Data_Byte(Address + 6) += ComboBoxPTTID发射.SelectedIndex << 2
         '"侧音" "0" "1"
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) += Get_Flag(CheckBox侧音.Checked) << 4
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) = Get_Flag(CheckBox按键音.Checked)
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) += Get_Flag(CheckBox省电.Checked) << 1
+        Channel_Data_Byte(Address + 6) += Get_Flag(CheckBox侧音.Checked) << 4
+        Channel_Data_Byte(Address + 7) = Get_Flag(CheckBox按键音.Checked)
+        Channel_Data_Byte(Address + 7) += Get_Flag(CheckBox省电.Checked) << 1
         ' ComboBox紧急呼叫开关 goes to bits 6-7, so its index must stay below 4.
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) += ComboBox紧急呼叫开关.SelectedIndex << 6
+        Channel_Data_Byte(Address + 7) += ComboBox紧急呼叫开关.SelectedIndex << 6
         ' Byte +8 takes the scan mode in bits 0-1, then one field per bit from bit 2 to bit 7.
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) = ComboBox扫描模式.SelectedIndex
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) += Get_Flag(CheckBox收音机自动切换.Checked) << 2
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) += ComboBox键盘锁.SelectedIndex << 3
+        Channel_Data_Byte(Address + 8) = ComboBox扫描模式.SelectedIndex
+        Channel_Data_Byte(Address + 8) += Get_Flag(CheckBox收音机自动切换.Checked) << 2
+        Channel_Data_Byte(Address + 8) += ComboBox键盘锁.SelectedIndex << 3
 
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) += Get_Flag(CheckBox显示信道别名.Checked) << 4
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) += Get_Flag(CheckBox显示PTTID.Checked) << 5
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) += Get_Flag(CheckBox键锁定.Checked) << 6
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) += Get_Flag(CheckBox扩频.Checked) << 7
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 9) = ComboBox背光灯.SelectedIndex
+        Channel_Data_Byte(Address + 8) += Get_Flag(CheckBox显示信道别名.Checked) << 4
+        Channel_Data_Byte(Address + 8) += Get_Flag(CheckBox显示PTTID.Checked) << 5
+        Channel_Data_Byte(Address + 8) += Get_Flag(CheckBox键锁定.Checked) << 6
+        Channel_Data_Byte(Address + 8) += Get_Flag(CheckBox扩频.Checked) << 7
+        Channel_Data_Byte(Address + 9) = ComboBox背光灯.SelectedIndex
         ' ComboBox工作模式 spans bits 2-6 below the bit-7 flag, so its index must stay below 32. The
         ' backlight uses bits 0-1.
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 9) += ComboBox工作模式.SelectedIndex << 2
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 9) += Get_Flag(CheckBox启用收音机.Checked) << 7
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 10) = ComboBoxCall铃.SelectedIndex
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 11) = ComboBox发射结束音.SelectedIndex
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 12) = ComboBox紧急信道.SelectedIndex
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 13) = ComboBox步进频率.SelectedIndex
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 14) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 15) = ComboBox背光灯模式.SelectedIndex
+        Channel_Data_Byte(Address + 9) += ComboBox工作模式.SelectedIndex << 2
+        Channel_Data_Byte(Address + 9) += Get_Flag(CheckBox启用收音机.Checked) << 7
+        Channel_Data_Byte(Address + 10) = ComboBoxCall铃.SelectedIndex
+        Channel_Data_Byte(Address + 11) = ComboBox发射结束音.SelectedIndex
+        Channel_Data_Byte(Address + 12) = ComboBox紧急信道.SelectedIndex
+        Channel_Data_Byte(Address + 13) = ComboBox步进频率.SelectedIndex
+        Channel_Data_Byte(Address + 14) = &H0
+        Channel_Data_Byte(Address + 15) = ComboBox背光灯模式.SelectedIndex
         '19 预载波时间
-        Pau_Channel_Data_Byte = &HCC3
+        Address = &HCC3
         ' Each delay is stored in tens, so "300" is stored as 30. The Double result is rounded to
         ' the nearest even number on assignment, so "15" and "25" both give 2. Non-numeric text,
         ' or a result past 255, throws.
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 0) = ComboBox预载波时间.Text / 10
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = ComboBox首位DTMF码延时.Text / 10
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = ComboBox特殊码延时.Text / 10
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = ComboBox数码间隔时间.Text / 10
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = ComboBox数码延时时间.Text / 10
+        Channel_Data_Byte(Address + 0) = ComboBox预载波时间.Text / 10
+        Channel_Data_Byte(Address + 1) = ComboBox首位DTMF码延时.Text / 10
+        Channel_Data_Byte(Address + 2) = ComboBox特殊码延时.Text / 10
+        Channel_Data_Byte(Address + 3) = ComboBox数码间隔时间.Text / 10
+        Channel_Data_Byte(Address + 4) = ComboBox数码延时时间.Text / 10
         ' "开机显示2"
-        Pau_Channel_Data_Byte = &HC20
+        Address = &HC20
         ' An empty text gives an empty array whose UBound is -1, so all six bytes become 0xFF.
         ' Bytes beyond the sixth are dropped.
         C_Ch = System.Text.Encoding.Default.GetBytes(TextBox开机显示2.Text)
         For i = 0 To 5
-            If i > UBound(C_Ch) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = GetASCIINum(C_Ch(i))
+            If i > UBound(C_Ch) Then Channel_Data_Byte(i + Address) = &HFF Else Channel_Data_Byte(i + Address) = GetASCIINum(C_Ch(i))
         Next
         '"开机显示1"
-        Pau_Channel_Data_Byte = &HC28
+        Address = &HC28
         C_Ch = System.Text.Encoding.Default.GetBytes(TextBox开机显示1.Text)
         For i = 0 To 5
-            If i > UBound(C_Ch) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = GetASCIINum(C_Ch(i))
+            If i > UBound(C_Ch) Then Channel_Data_Byte(i + Address) = &HFF Else Channel_Data_Byte(i + Address) = GetASCIINum(C_Ch(i))
         Next
         '"PTTID"
-        Pau_Channel_Data_Byte = &HC50
+        Address = &HC50
         ' There are 16 positions, each mapped through GetDTMFNum rather than GetASCIINum.
         C_Ch = System.Text.Encoding.Default.GetBytes(TextBoxPTTID.Text)
         For i = 0 To 15
-            If i > UBound(C_Ch) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = GetDTMFNum(C_Ch(i))
+            If i > UBound(C_Ch) Then Channel_Data_Byte(i + Address) = &HFF Else Channel_Data_Byte(i + Address) = GetDTMFNum(C_Ch(i))
         Next
         '"电子串号"
-        Pau_Channel_Data_Byte = &H28
+        Address = &H28
         ' The serial bytes are copied raw, without GetASCIINum, into 8 bytes at 0x28.
         KEY = System.Text.Encoding.Default.GetBytes(TextBox电子串号.Text)
         For i = 0 To 7
-            If i > UBound(KEY) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = KEY(i)
+            If i > UBound(KEY) Then Channel_Data_Byte(i + Address) = &HFF Else Channel_Data_Byte(i + Address) = KEY(i)
         Next
 
         '型号
-        Pau_Channel_Data_Byte = &H10
+        Address = &H10
         ' The name is written raw in UTF-8 with no padding, 7 bytes at 0x10-0x16. The following
         ' bytes keep 0xFF from the fill.
         Model_Name = "SMP-328"
         Model_Bytes = System.Text.Encoding.UTF8.GetBytes(Model_Name)
         For i = 0 To UBound(Model_Bytes)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = Model_Bytes(i)
+            Channel_Data_Byte(Address + i) = Model_Bytes(i)
         Next
         '频率范围
-        Pau_Channel_Data_Byte = &H80
+        Address = &H80
         ' The maximum goes at 0x80 and the minimum at 0x84, in the same 4-byte form as channel
         ' frequencies.
-        Channel_Freq_Write(Pau_Channel_Data_Byte, CDbl(TextBoxMaxFreqRang.Text))
-        Channel_Freq_Write(Pau_Channel_Data_Byte + 4, CDbl(TextBoxMinFreqRang.Text))
+        Channel_Freq_Write(Address, CDbl(TextBoxMaxFreqRang.Text))
+        Channel_Freq_Write(Address + 4, CDbl(TextBoxMinFreqRang.Text))
         '边带宽度
-        Pau_Channel_Data_Byte = &H90
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = &H50
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = &H80
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = &HF8
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = &H66
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = &H17
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = &HC0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) = &H4
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 9) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 10) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 11) = &H20
+        Address = &H90
+        Channel_Data_Byte(Address) = &H50
+        Channel_Data_Byte(Address + 1) = &H80
+        Channel_Data_Byte(Address + 2) = &HF8
+        Channel_Data_Byte(Address + 3) = &H66
+        Channel_Data_Byte(Address + 4) = &H17
+        Channel_Data_Byte(Address + 5) = &HC0
+        Channel_Data_Byte(Address + 6) = &H0
+        Channel_Data_Byte(Address + 7) = &H4
+        Channel_Data_Byte(Address + 8) = &H0
+        Channel_Data_Byte(Address + 9) = &H0
+        Channel_Data_Byte(Address + 10) = &H0
+        Channel_Data_Byte(Address + 11) = &H20
 
         '确认密码
-        Pau_Channel_Data_Byte = C_ParrwordAddress
+        Address = C_ParrwordAddress
         ' Only the first three bytes of the confirmation text are stored, raw. Shorter text is
         ' padded with 0xFF.
         KEY = System.Text.Encoding.Default.GetBytes(TextBox确认新密码.Text)
         For i = 0 To 2
-            If i > UBound(KEY) Then Channel_Data_Byte(i + Pau_Channel_Data_Byte) = &HFF Else Channel_Data_Byte(i + Pau_Channel_Data_Byte) = KEY(i)
+            If i > UBound(KEY) Then Channel_Data_Byte(i + Address) = &HFF Else Channel_Data_Byte(i + Address) = KEY(i)
         Next
         '电压
-        Pau_Channel_Data_Byte = &HB0
+        Address = &HB0
         ' Each text is converted straight to a Byte, so it must be a number that rounds into 0-255
         ' or the conversion throws.
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox待机低压.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = TextBox待机1级.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = TextBox待机2级.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = TextBox发射低压.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = TextBox发射1级.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = TextBox发射2级.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = TextBox发射最高电压.Text
-        Pau_Channel_Data_Byte = &HBA
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = &H78
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = &HA
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = &HC8
+        Channel_Data_Byte(Address) = TextBox待机低压.Text
+        Channel_Data_Byte(Address + 1) = TextBox待机1级.Text
+        Channel_Data_Byte(Address + 2) = TextBox待机2级.Text
+        Channel_Data_Byte(Address + 3) = TextBox发射低压.Text
+        Channel_Data_Byte(Address + 4) = TextBox发射1级.Text
+        Channel_Data_Byte(Address + 5) = TextBox发射2级.Text
+        Channel_Data_Byte(Address + 6) = TextBox发射最高电压.Text
+        Address = &HBA
+        Channel_Data_Byte(Address) = &H78
+        Channel_Data_Byte(Address + 1) = &HA
+        Channel_Data_Byte(Address + 2) = &HC8
 
-        Pau_Channel_Data_Byte = &H250
+        Address = &H250
         '频段1            
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 0) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = &H5
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = &H12
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) = &H3
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 9) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 10) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 11) = &H0
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 12) = &H1
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 13) = &H3
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 14) = &H1
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 15) = &H4
+        Channel_Data_Byte(Address + 0) = &H0
+        Channel_Data_Byte(Address + 1) = &H5
+        Channel_Data_Byte(Address + 2) = &H0
+        Channel_Data_Byte(Address + 3) = &H0
+        Channel_Data_Byte(Address + 4) = &H0
+        Channel_Data_Byte(Address + 5) = &H0
+        Channel_Data_Byte(Address + 6) = &H12
+        Channel_Data_Byte(Address + 7) = &H3
+        Channel_Data_Byte(Address + 8) = &H0
+        Channel_Data_Byte(Address + 9) = &H0
+        Channel_Data_Byte(Address + 10) = &H0
+        Channel_Data_Byte(Address + 11) = &H0
+        Channel_Data_Byte(Address + 12) = &H1
+        Channel_Data_Byte(Address + 13) = &H3
+        Channel_Data_Byte(Address + 14) = &H1
+        Channel_Data_Byte(Address + 15) = &H4
         '频段边界
-        Pau_Channel_Data_Byte = &H260
+        Address = &H260
         ' Each boundary is a 16-bit value, high byte first, so 1360 is written as 5 then 80. The
         ' text must lie in 0-65535.
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox低频率.Text \ &H100
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = TextBox低频率.Text Mod &H100
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = TextBox中频率.Text \ &H100
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = TextBox中频率.Text Mod &H100
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = TextBox高频率.Text \ &H100
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = TextBox高频率.Text Mod &H100
+        Channel_Data_Byte(Address) = TextBox低频率.Text \ &H100
+        Channel_Data_Byte(Address + 1) = TextBox低频率.Text Mod &H100
+        Channel_Data_Byte(Address + 2) = TextBox中频率.Text \ &H100
+        Channel_Data_Byte(Address + 3) = TextBox中频率.Text Mod &H100
+        Channel_Data_Byte(Address + 4) = TextBox高频率.Text \ &H100
+        Channel_Data_Byte(Address + 5) = TextBox高频率.Text Mod &H100
 
         '功率
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = TextBox低频率高功率.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 7) = TextBox中频率高功率.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 8) = TextBox高频率高功率.Text
+        Channel_Data_Byte(Address + 6) = TextBox低频率高功率.Text
+        Channel_Data_Byte(Address + 7) = TextBox中频率高功率.Text
+        Channel_Data_Byte(Address + 8) = TextBox高频率高功率.Text
         ' The mid-power group at 0x269 and the low-power group at 0x26C follow the high-power
         ' group at 0x266. All three are contiguous, each ordered low, middle, high band.
-        Pau_Channel_Data_Byte = &H269
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox低频率中功率.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = TextBox中频率中功率.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = TextBox高频率中功率.Text
-        Pau_Channel_Data_Byte = &H26C
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox低频率低功率.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = TextBox中频率低功率.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = TextBox高频率低功率.Text
+        Address = &H269
+        Channel_Data_Byte(Address) = TextBox低频率中功率.Text
+        Channel_Data_Byte(Address + 1) = TextBox中频率中功率.Text
+        Channel_Data_Byte(Address + 2) = TextBox高频率中功率.Text
+        Address = &H26C
+        Channel_Data_Byte(Address) = TextBox低频率低功率.Text
+        Channel_Data_Byte(Address + 1) = TextBox中频率低功率.Text
+        Channel_Data_Byte(Address + 2) = TextBox高频率低功率.Text
         '晶体偏差
-        Pau_Channel_Data_Byte = &H270
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox晶体偏差.Text
+        Address = &H270
+        Channel_Data_Byte(Address) = TextBox晶体偏差.Text
 
         '参数表
-        Pau_Channel_Data_Byte = &H280
+        Address = &H280
         ReDim DDD(41, 2)
         DDD(0, 0) = 48
         DDD(0, 1) = 1
@@ -522,14 +522,14 @@ Partial Public Class Form1
         For i = 0 To UBound(D_ZheLiao)
             ' Each entry is written as its first column, second column high byte, low byte, then
             ' third column, so 41216 becomes 161, 0. The second column must stay within 0-65535.
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 0 + i * 4) = D_ZheLiao(i, 0)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 1 + i * 4) = D_ZheLiao(i, 1) >> 8 And &HFF
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 2 + i * 4) = D_ZheLiao(i, 1) And &HFF
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 3 + i * 4) = D_ZheLiao(i, 2)
+            Channel_Data_Byte(Address + 0 + i * 4) = D_ZheLiao(i, 0)
+            Channel_Data_Byte(Address + 1 + i * 4) = D_ZheLiao(i, 1) >> 8 And &HFF
+            Channel_Data_Byte(Address + 2 + i * 4) = D_ZheLiao(i, 1) And &HFF
+            Channel_Data_Byte(Address + 3 + i * 4) = D_ZheLiao(i, 2)
         Next
 
         '峰值偏差(WIDE)
-        Pau_Channel_Data_Byte = &H360
+        Address = &H360
         ' The same applies to D_ZheLiao: after this ReDim it still points at the 42-entry array,
         ' while DDD gets a fresh 13-row one.
         ReDim DDD(12, 2)
@@ -594,15 +594,15 @@ Partial Public Class Form1
         ' fit 16 bits. For example, open 20 and close 15 give 2575, written as 10, 15.
         D_kuan(8, 1) = TextBox宽带噪声开启阀值.Text << 7 Or TextBox宽带关闭阀值.Text
         For i = 0 To UBound(D_kuan)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 0 + i * 4) = D_kuan(i, 0)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 1 + i * 4) = D_kuan(i, 1) >> 8 And &HFF
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 2 + i * 4) = D_kuan(i, 1) And &HFF
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 3 + i * 4) = D_kuan(i, 2)
+            Channel_Data_Byte(Address + 0 + i * 4) = D_kuan(i, 0)
+            Channel_Data_Byte(Address + 1 + i * 4) = D_kuan(i, 1) >> 8 And &HFF
+            Channel_Data_Byte(Address + 2 + i * 4) = D_kuan(i, 1) And &HFF
+            Channel_Data_Byte(Address + 3 + i * 4) = D_kuan(i, 2)
         Next
 
 
         '峰值偏差(NARROW)
-        Pau_Channel_Data_Byte = &H3B0
+        Address = &H3B0
         ' ReDim gives DDD a new array, and D_kuan still refers to the old one. Without it, the
         ' narrow values below would be written through the shared reference into the wide table.
         ReDim DDD(12, 2)
@@ -662,14 +662,14 @@ Partial Public Class Form1
         ' 0x27E, and ends at 0x3E3, before the key table at 0x400.
         D_zhai(8, 1) = TextBox窄带开启阀值.Text << 7 Or TextBox窄带关闭阀值.Text
         For i = 0 To UBound(D_zhai)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 0 + i * 4) = D_zhai(i, 0)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 1 + i * 4) = D_zhai(i, 1) >> 8 And &HFF
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 2 + i * 4) = D_zhai(i, 1) And &HFF
-            Channel_Data_Byte(Pau_Channel_Data_Byte + 3 + i * 4) = D_zhai(i, 2)
+            Channel_Data_Byte(Address + 0 + i * 4) = D_zhai(i, 0)
+            Channel_Data_Byte(Address + 1 + i * 4) = D_zhai(i, 1) >> 8 And &HFF
+            Channel_Data_Byte(Address + 2 + i * 4) = D_zhai(i, 1) And &HFF
+            Channel_Data_Byte(Address + 3 + i * 4) = D_zhai(i, 2)
         Next
 
         '按键表
-        Pau_Channel_Data_Byte = &H400
+        Address = &H400
         ReDim OldTAB(19)
         OldTAB(0) = &H10
         OldTAB(1) = &H12
@@ -694,11 +694,11 @@ Partial Public Class Form1
 
         data_kp = OldTAB
         For i = 0 To (UBound(data_kp))
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = data_kp(i)
+            Channel_Data_Byte(Address + i) = data_kp(i)
         Next
 
         '静噪等级
-        Pau_Channel_Data_Byte = &H420
+        Address = &H420
 
         Dim ALL_JQ() As Integer
         ALL_JQ = {135, 130, 122, 118, 116, 115, 114, 113, 112, 80}
@@ -723,23 +723,23 @@ Partial Public Class Form1
             ' Each byte is 0x89 (137) minus the level, so a higher level gives a lower byte. Level
             ' 120 gives 17 here and 16 in the second table. A level above 137 makes the result
             ' negative, and the conversion throws.
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = &H89 - ALL_JQ(i)
+            Channel_Data_Byte(Address + i) = &H89 - ALL_JQ(i)
         Next
 
         For i = 0 To (UBound(S_A))
             ' The second table starts at 0x42A, right after the ten bytes of the first.
-            Channel_Data_Byte(UBound(ALL_JQ) + 1 + Pau_Channel_Data_Byte + i) = &H89 - S_A(i)
+            Channel_Data_Byte(UBound(ALL_JQ) + 1 + Address + i) = &H89 - S_A(i)
         Next
 
-        Pau_Channel_Data_Byte = &H440
+        Address = &H440
         VOX_TAB = {254, 13, 250, 15, 9, 2, 16, 17, 18, 252, 3, 253, 255, 255, 255, 251, 255, 255, 255}
 
         For i = 0 To (UBound(VOX_TAB))
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = VOX_TAB(i)
+            Channel_Data_Byte(Address + i) = VOX_TAB(i)
         Next
 
         'VOX等级
-        Pau_Channel_Data_Byte = &H460
+        Address = &H460
         VOX_JQ = {135, 130, 122, 118, 116, 115, 114, 113, 112, 80}
         D_KaiGuan = {135, 134, 125, 122, 119, 118, 117, 116, 115, 114}
         For i = 0 To 8
@@ -759,33 +759,33 @@ Partial Public Class Form1
         Next
 
         For i = 0 To (UBound(VOX_JQ))
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = VOX_JQ(i)
+            Channel_Data_Byte(Address + i) = VOX_JQ(i)
         Next
-        Pau_Channel_Data_Byte = &H470
+        Address = &H470
         For i = 0 To (UBound(D_KaiGuan))
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = D_KaiGuan(i)
+            Channel_Data_Byte(Address + i) = D_KaiGuan(i)
         Next
         '宽带频偏
-        Pau_Channel_Data_Byte = &H480
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox宽频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = TextBox宽CTC频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = TextBox宽DCS频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = TextBox宽DTMF幅度.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = TextBox宽1750幅度.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = TextBox宽4095MHZ频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = TextBox宽4550MHZ频偏.Text
+        Address = &H480
+        Channel_Data_Byte(Address) = TextBox宽频偏.Text
+        Channel_Data_Byte(Address + 1) = TextBox宽CTC频偏.Text
+        Channel_Data_Byte(Address + 2) = TextBox宽DCS频偏.Text
+        Channel_Data_Byte(Address + 3) = TextBox宽DTMF幅度.Text
+        Channel_Data_Byte(Address + 4) = TextBox宽1750幅度.Text
+        Channel_Data_Byte(Address + 5) = TextBox宽4095MHZ频偏.Text
+        Channel_Data_Byte(Address + 6) = TextBox宽4550MHZ频偏.Text
         '窄带频偏
-        Pau_Channel_Data_Byte = &H490
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = TextBox窄频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 1) = TextBox窄CTC频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 2) = TextBox窄DCS频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 3) = TextBox窄DTMF幅度.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 4) = TextBox窄1750幅度.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 5) = TextBox窄4095MHZ频偏.Text
-        Channel_Data_Byte(Pau_Channel_Data_Byte + 6) = TextBox窄4550MHZ频偏.Text
+        Address = &H490
+        Channel_Data_Byte(Address) = TextBox窄频偏.Text
+        Channel_Data_Byte(Address + 1) = TextBox窄CTC频偏.Text
+        Channel_Data_Byte(Address + 2) = TextBox窄DCS频偏.Text
+        Channel_Data_Byte(Address + 3) = TextBox窄DTMF幅度.Text
+        Channel_Data_Byte(Address + 4) = TextBox窄1750幅度.Text
+        Channel_Data_Byte(Address + 5) = TextBox窄4095MHZ频偏.Text
+        Channel_Data_Byte(Address + 6) = TextBox窄4550MHZ频偏.Text
         '频率范围对应脱敏电平  ASSIC码
-        Pau_Channel_Data_Byte = &H500
-        Desense_Addr = Pau_Channel_Data_Byte
+        Address = &H500
+        Desense_Addr = Address
         ReDim STR_TAB(25, 0)
         STR_TAB(0, 0) = " 630 670"
         STR_TAB(1, 0) = " 693 719"
@@ -824,8 +824,8 @@ Partial Public Class Form1
             Next
         Next
         '开机显示菜单
-        Pau_Channel_Data_Byte = &H600
-        Text_Addr = Pau_Channel_Data_Byte
+        Address = &H600
+        Text_Addr = Address
         ReDim STR_TAB(35, 0)
         STR_TAB(0, 0) = " RADIO  "
         STR_TAB(1, 0) = "SAVE ?  "
@@ -875,8 +875,8 @@ Partial Public Class Form1
 
 
         '名称表
-        Pau_Channel_Data_Byte = &H720
-        Name_Addr = Pau_Channel_Data_Byte
+        Address = &H720
+        Name_Addr = Address
         ReDim OldTAB(35)
         OldTAB(0) = &H0
         OldTAB(1) = &H1
@@ -919,28 +919,28 @@ Partial Public Class Form1
         For i = 0 To UBound(NAME_data)
             Channel_Data_Byte(Name_Addr + i) = NAME_data(i)
         Next
-        Pau_Channel_Data_Byte = &H750
+        Address = &H750
 
         ' 0x750 holds the name table size minus 2, which is 34.
 
         '---------------------------------------------------------菜单 FLAG表
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = UBound(NAME_data) + 1 - 2
-        Pau_Channel_Data_Byte = &H751
+        Channel_Data_Byte(Address) = UBound(NAME_data) + 1 - 2
+        Address = &H751
 
         ' CHSUM is stored in one byte.
-        Channel_Data_Byte(Pau_Channel_Data_Byte) = CHSUM
+        Channel_Data_Byte(Address) = CHSUM
 
-        Pau_Channel_Data_Byte = &H752
+        Address = &H752
         OldTAB = {3, 9, 10, &H4, &H4, &H2, &H2, &HC7, &H2, &H2, 5, &H33, &H68, 10, 2, 3, &H33, &H33, &H33, 0, 3, 5, &H2, 2, 44, 2, &HC8, 2, 3, 2, 5, 3, 2, 2, 5, 7}
 
         ' The 36 flag bytes fill 0x752-0x775, below the menu names at 0x780.
         For i = 0 To UBound(OldTAB)
-            Channel_Data_Byte(Pau_Channel_Data_Byte + i) = OldTAB(i)
+            Channel_Data_Byte(Address + i) = OldTAB(i)
         Next
 
         '菜单名称
-        Pau_Channel_Data_Byte = &H780
-        Menu_Name_Addr = Pau_Channel_Data_Byte
+        Address = &H780
+        Menu_Name_Addr = Address
         ReDim STR_TAB(35, 0)
         STR_TAB(0, 0) = "SCAN  "
         STR_TAB(1, 0) = "TOT   "
@@ -989,8 +989,8 @@ Partial Public Class Form1
         Next
 
         '音调频率表
-        Pau_Channel_Data_Byte = &H900
-        Tone_Freq_Addr = Pau_Channel_Data_Byte
+        Address = &H900
+        Tone_Freq_Addr = Address
         Tone_Freq = {262, 293, 329, 349, 392, 440, 494, 523, 586, 658, 697, 783, 879, 987, 1045, 1171, 1316, 1393, 1563, 1755, 1971, _
                      440, 485, 531, 576, 621, 667, 712, 757, 803, 848, 893, 939, 984, 1029, 1075, 1120, 1165, 1211, 1256, 1301, _
                      1347, 1392, 1437, 1483, 1528, 1573, 1619, 1664, 1709, 1755, 1800}
@@ -1003,8 +1003,8 @@ Partial Public Class Form1
         Next
 
         '提示音
-        Pau_Channel_Data_Byte = &H980
-        Music_Addr1 = Pau_Channel_Data_Byte
+        Address = &H980
+        Music_Addr1 = Address
         GetMusicTAB(Music1, 4, 4)
         ' The copy runs Temp_TAB(0)+2 byte pairs from the table GetMusicTAB just filled, so it
         ' must follow that call before the next one refills Temp_TAB. These slots are 8 bytes
@@ -1014,16 +1014,16 @@ Partial Public Class Form1
             Channel_Data_Byte(Music_Addr1 + 1 + i * 2) = Temp_TAB(i * 2 + 1)
         Next
 
-        Pau_Channel_Data_Byte = &H988
-        Music_Addr2 = Pau_Channel_Data_Byte
+        Address = &H988
+        Music_Addr2 = Address
         GetMusicTAB(Music2, 4, 4)
         For i = 0 To Temp_TAB(0) + 1
             Channel_Data_Byte(Music_Addr2 + i * 2) = Temp_TAB(i * 2)
             Channel_Data_Byte(Music_Addr2 + 1 + i * 2) = Temp_TAB(i * 2 + 1)
         Next
 
-        Pau_Channel_Data_Byte = &H990
-        Music_Addr3 = Pau_Channel_Data_Byte
+        Address = &H990
+        Music_Addr3 = Address
         GetMusicTAB(Music3, 4, 4)
         For i = 0 To Temp_TAB(0) + 1
             Channel_Data_Byte(Music_Addr3 + i * 2) = Temp_TAB(i * 2)

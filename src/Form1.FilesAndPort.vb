@@ -443,7 +443,7 @@ Partial Public Class Form1
     Public Sub RSR232_Start(ByVal com As Byte, ByVal page As Byte, ByVal add As Byte) '串口启动
         ' Cleared here and set again only when the port cannot be opened, so callers can test it
         ' after this returns.
-        F_COM_TrueOrFlase = False
+        F_COM_OpenFailed = False
         Try
             If SerialPort1.IsOpen = False Then
                 SerialPort1.Open()
@@ -456,7 +456,7 @@ Partial Public Class Form1
                     MsgBox("无法打开串口,请检查端口是否被其它程序占用!!!", 48 + 0 + 0, Type)
             End Select
 
-            F_COM_TrueOrFlase = True
+            F_COM_OpenFailed = True
             ' On failure nothing is sent and the timer is not started.
             Exit Sub
         End Try

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' password view shows only the stored password. The debug view shows calibration values.
     ''' </summary>
     Sub Channel_Data_Read()
-        Dim ChNo, A As Integer
+        Dim Address, A As Integer
         If F_Debugging = False Then
             If F_ReadParrword = False Then
                 ' The working channel at 0xD30 uses the same record layout as each table entry: RX
@@ -71,181 +71,181 @@ Partial Public Class Form1
                     End If
                 Next
                 ''''''''''addr=0xCD0   公共参数
-                ChNo = &HCD0
+                Address = &HCD0
                 ' Each byte here is used as an index, so it must be below that combo's item count.
                 ' Offset 14 is not read.
-                ComboBox自动关机.SelectedIndex = Channel_Data_Byte(ChNo)
-                ComboBox静噪等级.SelectedIndex = Channel_Data_Byte(ChNo + 1)
-                ComboBox声控增益.SelectedIndex = Channel_Data_Byte(ChNo + 2)
-                ComboBox超时禁发.SelectedIndex = Channel_Data_Byte(ChNo + 3)
-                ComboBox声控延时.SelectedIndex = Channel_Data_Byte(ChNo + 4)
-                ComboBox优先信道.SelectedIndex = Channel_Data_Byte(ChNo + 5)
-                ComboBox消除尾音.SelectedIndex = Channel_Data_Byte(ChNo + 6) And (Bit0 Or Bit1)
-                ComboBoxPTTID发射.SelectedIndex = (Channel_Data_Byte(ChNo + 6) And (Bit2 Or Bit3)) >> 2
+                ComboBox自动关机.SelectedIndex = Channel_Data_Byte(Address)
+                ComboBox静噪等级.SelectedIndex = Channel_Data_Byte(Address + 1)
+                ComboBox声控增益.SelectedIndex = Channel_Data_Byte(Address + 2)
+                ComboBox超时禁发.SelectedIndex = Channel_Data_Byte(Address + 3)
+                ComboBox声控延时.SelectedIndex = Channel_Data_Byte(Address + 4)
+                ComboBox优先信道.SelectedIndex = Channel_Data_Byte(Address + 5)
+                ComboBox消除尾音.SelectedIndex = Channel_Data_Byte(Address + 6) And (Bit0 Or Bit1)
+                ComboBoxPTTID发射.SelectedIndex = (Channel_Data_Byte(Address + 6) And (Bit2 Or Bit3)) >> 2
                 ' A nonzero masked value converts to True, so shifting the bit down is optional.
                 ' Bit4 gives 16, which is True.
-                CheckBox侧音.Checked = (Channel_Data_Byte(ChNo + 6) And Bit4)
-                CheckBox按键音.Checked = (Channel_Data_Byte(ChNo + 7) And Bit0)
-                CheckBox省电.Checked = (Channel_Data_Byte(ChNo + 7) And Bit1)
-                ComboBox紧急呼叫开关.SelectedIndex = (Channel_Data_Byte(ChNo + 7) And (Bit6 Or Bit7)) >> 6
-                ComboBox扫描模式.SelectedIndex = Channel_Data_Byte(ChNo + 8) And (Bit0 Or Bit1)
-                CheckBox收音机自动切换.Checked = (Channel_Data_Byte(ChNo + 8) And Bit2) >> 2
-                ComboBox键盘锁.SelectedIndex = (Channel_Data_Byte(ChNo + 8) And Bit3) >> 3
-                CheckBox显示信道别名.Checked = (Channel_Data_Byte(ChNo + 8) And Bit4) >> 4
-                CheckBox显示PTTID.Checked = (Channel_Data_Byte(ChNo + 8) And Bit5)
-                CheckBox键锁定.Checked = (Channel_Data_Byte(ChNo + 8) And Bit6)
-                CheckBox扩频.Checked = (Channel_Data_Byte(ChNo + 8) And Bit7)
-                ComboBox背光灯.SelectedIndex = Channel_Data_Byte(ChNo + 9) And (Bit0 Or Bit1)
-                ComboBox工作模式.SelectedIndex = (Channel_Data_Byte(ChNo + 9) And (Bit2 Or Bit3)) >> 2
-                CheckBox启用收音机.Checked = (Channel_Data_Byte(ChNo + 9) And Bit7) >> 7
-                ComboBoxCall铃.SelectedIndex = Channel_Data_Byte(ChNo + 10)
-                ComboBox发射结束音.SelectedIndex = Channel_Data_Byte(ChNo + 11)
-                ComboBox紧急信道.SelectedIndex = Channel_Data_Byte(ChNo + 12)
-                ComboBox步进频率.SelectedIndex = Channel_Data_Byte(ChNo + 13)
-                ComboBox背光灯模式.SelectedIndex = Channel_Data_Byte(ChNo + 15)
+                CheckBox侧音.Checked = (Channel_Data_Byte(Address + 6) And Bit4)
+                CheckBox按键音.Checked = (Channel_Data_Byte(Address + 7) And Bit0)
+                CheckBox省电.Checked = (Channel_Data_Byte(Address + 7) And Bit1)
+                ComboBox紧急呼叫开关.SelectedIndex = (Channel_Data_Byte(Address + 7) And (Bit6 Or Bit7)) >> 6
+                ComboBox扫描模式.SelectedIndex = Channel_Data_Byte(Address + 8) And (Bit0 Or Bit1)
+                CheckBox收音机自动切换.Checked = (Channel_Data_Byte(Address + 8) And Bit2) >> 2
+                ComboBox键盘锁.SelectedIndex = (Channel_Data_Byte(Address + 8) And Bit3) >> 3
+                CheckBox显示信道别名.Checked = (Channel_Data_Byte(Address + 8) And Bit4) >> 4
+                CheckBox显示PTTID.Checked = (Channel_Data_Byte(Address + 8) And Bit5)
+                CheckBox键锁定.Checked = (Channel_Data_Byte(Address + 8) And Bit6)
+                CheckBox扩频.Checked = (Channel_Data_Byte(Address + 8) And Bit7)
+                ComboBox背光灯.SelectedIndex = Channel_Data_Byte(Address + 9) And (Bit0 Or Bit1)
+                ComboBox工作模式.SelectedIndex = (Channel_Data_Byte(Address + 9) And (Bit2 Or Bit3)) >> 2
+                CheckBox启用收音机.Checked = (Channel_Data_Byte(Address + 9) And Bit7) >> 7
+                ComboBoxCall铃.SelectedIndex = Channel_Data_Byte(Address + 10)
+                ComboBox发射结束音.SelectedIndex = Channel_Data_Byte(Address + 11)
+                ComboBox紧急信道.SelectedIndex = Channel_Data_Byte(Address + 12)
+                ComboBox步进频率.SelectedIndex = Channel_Data_Byte(Address + 13)
+                ComboBox背光灯模式.SelectedIndex = Channel_Data_Byte(Address + 15)
 
                 ''''''''''addr=0xCC3   按键定义数据   
-                ChNo = &HCC3
+                Address = &HCC3
                 ' These delays are stored in units of 10: a byte of 25 shows as "250".
-                ComboBox预载波时间.Text = CStr(Channel_Data_Byte(ChNo) * 10)
-                ComboBox首位DTMF码延时.Text = CStr(Channel_Data_Byte(ChNo + 1) * 10)
-                ComboBox特殊码延时.Text = CStr(Channel_Data_Byte(ChNo + 2) * 10)
-                ComboBox数码间隔时间.Text = CStr(Channel_Data_Byte(ChNo + 3) * 10)
-                ComboBox数码延时时间.Text = CStr(Channel_Data_Byte(ChNo + 4) * 10)
+                ComboBox预载波时间.Text = CStr(Channel_Data_Byte(Address) * 10)
+                ComboBox首位DTMF码延时.Text = CStr(Channel_Data_Byte(Address + 1) * 10)
+                ComboBox特殊码延时.Text = CStr(Channel_Data_Byte(Address + 2) * 10)
+                ComboBox数码间隔时间.Text = CStr(Channel_Data_Byte(Address + 3) * 10)
+                ComboBox数码延时时间.Text = CStr(Channel_Data_Byte(Address + 4) * 10)
 
-                ChNo = &HC20
+                Address = &HC20
                 TextBox开机显示2.Text = ""
                 For A = 0 To 5
-                    If Channel_Data_Byte(A + ChNo) > UBound(ASCII_TAB) Then
+                    If Channel_Data_Byte(A + Address) > UBound(ASCII_TAB) Then
                         TextBox开机显示2.Text &= ""
                     Else
-                        TextBox开机显示2.Text &= ASCII_TAB(Channel_Data_Byte(A + ChNo))
+                        TextBox开机显示2.Text &= ASCII_TAB(Channel_Data_Byte(A + Address))
                     End If
                 Next
-                ChNo = &HC28
+                Address = &HC28
                 TextBox开机显示1.Text = ""
                 For A = 0 To 5
-                    If Channel_Data_Byte(A + ChNo) > UBound(ASCII_TAB) Then
+                    If Channel_Data_Byte(A + Address) > UBound(ASCII_TAB) Then
                         TextBox开机显示1.Text &= ""
                     Else
-                        TextBox开机显示1.Text &= ASCII_TAB(Channel_Data_Byte(A + ChNo))
+                        TextBox开机显示1.Text &= ASCII_TAB(Channel_Data_Byte(A + Address))
                     End If
                 Next
                 ' The PTT ID holds up to 16 digits. 0xFF ends it early.
-                ChNo = &HC50
+                Address = &HC50
                 TextBoxPTTID.Text = ""
                 For A = 0 To 15
-                    If Channel_Data_Byte(A + ChNo) = &HFF Then
+                    If Channel_Data_Byte(A + Address) = &HFF Then
                         Exit For
                     End If
-                    If Channel_Data_Byte(A + ChNo) > UBound(DTMF_Disp_TBL) Then
+                    If Channel_Data_Byte(A + Address) > UBound(DTMF_Disp_TBL) Then
                         TextBoxPTTID.Text &= ""
                     Else
-                        TextBoxPTTID.Text &= DTMF_Disp_TBL(Channel_Data_Byte(A + ChNo))
+                        TextBoxPTTID.Text &= DTMF_Disp_TBL(Channel_Data_Byte(A + Address))
                     End If
                 Next
-                ChNo = &H28
+                Address = &H28
                 '''''''''''''''''''开始信息addr=0x28
                 Dim SN As Byte()
                 SN = New Byte(7) {}
                 For A = 0 To 7
-                    SN(A) = Channel_Data_Byte(A + ChNo)
+                    SN(A) = Channel_Data_Byte(A + Address)
                 Next
                 ' The serial number is decoded with the machine's default ANSI code page, so
                 ' non-ASCII bytes can show differently on different systems.
                 TextBox电子串号.Text = New String(System.Text.Encoding.Default.GetChars(SN))
 
             Else
-                ChNo = C_ParrwordAddress
+                Address = C_ParrwordAddress
                 Dim PRDW As Byte()
                 PRDW = New Byte(7) {}
                 ' The password is the three bytes at 0xAC.
                 For A = 0 To 2
-                    PRDW(A) = Channel_Data_Byte(A + ChNo)
+                    PRDW(A) = Channel_Data_Byte(A + Address)
                 Next
                 TextBox显示写频密码.Text = New String(System.Text.Encoding.Default.GetChars(PRDW))
 
             End If
         Else
 
-            ChNo = &H80
-            TextBoxMaxFreqRang.Text = CStr(Channel_Freq(ChNo))
-            TextBoxMinFreqRang.Text = CStr(Channel_Freq(ChNo + 4))
+            Address = &H80
+            TextBoxMaxFreqRang.Text = CStr(Channel_Freq(Address))
+            TextBoxMinFreqRang.Text = CStr(Channel_Freq(Address + 4))
 
-            ChNo = &HB0
-            TextBox待机低压.Text = CStr(Channel_Data_Byte(ChNo))
-            TextBox待机1级.Text = CStr(Channel_Data_Byte(ChNo + 1))
-            TextBox待机2级.Text = CStr(Channel_Data_Byte(ChNo + 2))
-            TextBox发射低压.Text = CStr(Channel_Data_Byte(ChNo + 3))
-            TextBox发射1级.Text = CStr(Channel_Data_Byte(ChNo + 4))
-            TextBox发射2级.Text = CStr(Channel_Data_Byte(ChNo + 5))
-            TextBox发射最高电压.Text = CStr(Channel_Data_Byte(ChNo + 6))
+            Address = &HB0
+            TextBox待机低压.Text = CStr(Channel_Data_Byte(Address))
+            TextBox待机1级.Text = CStr(Channel_Data_Byte(Address + 1))
+            TextBox待机2级.Text = CStr(Channel_Data_Byte(Address + 2))
+            TextBox发射低压.Text = CStr(Channel_Data_Byte(Address + 3))
+            TextBox发射1级.Text = CStr(Channel_Data_Byte(Address + 4))
+            TextBox发射2级.Text = CStr(Channel_Data_Byte(Address + 5))
+            TextBox发射最高电压.Text = CStr(Channel_Data_Byte(Address + 6))
 
-            ChNo = &H260
+            Address = &H260
             ' These are big-endian 16-bit values: bytes 0x12, 0x34 give 4660.
-            TextBox低频率.Text = CStr(Channel_Data_Byte(ChNo) * 256 + Channel_Data_Byte(ChNo + 1))
-            TextBox中频率.Text = CStr(Channel_Data_Byte(ChNo + 2) * 256 + Channel_Data_Byte(ChNo + 3))
-            TextBox高频率.Text = CStr(Channel_Data_Byte(ChNo + 4) * 256 + Channel_Data_Byte(ChNo + 5))
-            TextBox低频率高功率.Text = CStr(Channel_Data_Byte(ChNo + 6))
-            TextBox中频率高功率.Text = CStr(Channel_Data_Byte(ChNo + 7))
-            TextBox高频率高功率.Text = CStr(Channel_Data_Byte(ChNo + 8))
-            ChNo = &H269
-            TextBox低频率中功率.Text = CStr(Channel_Data_Byte(ChNo))
-            TextBox中频率中功率.Text = CStr(Channel_Data_Byte(ChNo + 1))
-            TextBox高频率中功率.Text = CStr(Channel_Data_Byte(ChNo + 2))
-            ChNo = &H26C
-            TextBox低频率低功率.Text = CStr(Channel_Data_Byte(ChNo))
-            TextBox中频率低功率.Text = CStr(Channel_Data_Byte(ChNo + 1))
-            TextBox高频率低功率.Text = CStr(Channel_Data_Byte(ChNo + 2))
+            TextBox低频率.Text = CStr(Channel_Data_Byte(Address) * 256 + Channel_Data_Byte(Address + 1))
+            TextBox中频率.Text = CStr(Channel_Data_Byte(Address + 2) * 256 + Channel_Data_Byte(Address + 3))
+            TextBox高频率.Text = CStr(Channel_Data_Byte(Address + 4) * 256 + Channel_Data_Byte(Address + 5))
+            TextBox低频率高功率.Text = CStr(Channel_Data_Byte(Address + 6))
+            TextBox中频率高功率.Text = CStr(Channel_Data_Byte(Address + 7))
+            TextBox高频率高功率.Text = CStr(Channel_Data_Byte(Address + 8))
+            Address = &H269
+            TextBox低频率中功率.Text = CStr(Channel_Data_Byte(Address))
+            TextBox中频率中功率.Text = CStr(Channel_Data_Byte(Address + 1))
+            TextBox高频率中功率.Text = CStr(Channel_Data_Byte(Address + 2))
+            Address = &H26C
+            TextBox低频率低功率.Text = CStr(Channel_Data_Byte(Address))
+            TextBox中频率低功率.Text = CStr(Channel_Data_Byte(Address + 1))
+            TextBox高频率低功率.Text = CStr(Channel_Data_Byte(Address + 2))
 
-            ChNo = &H270
-            TextBox晶体偏差.Text = CStr(Channel_Data_Byte(ChNo))
+            Address = &H270
+            TextBox晶体偏差.Text = CStr(Channel_Data_Byte(Address))
 
-            ChNo = &H360
+            Address = &H360
             Dim tempdata As Integer
             ' This reads bytes 0x381 and 0x382. The upper 9 bits of the 16-bit value are the open
             ' threshold and the low 7 bits are the close threshold. For example, 0x12B4 gives 37
             ' and 52.
-            tempdata = Channel_Data_Byte(ChNo + 1 + &H20)
-            tempdata = (tempdata << 8) Or Channel_Data_Byte(ChNo + 2 + &H20)
+            tempdata = Channel_Data_Byte(Address + 1 + &H20)
+            tempdata = (tempdata << 8) Or Channel_Data_Byte(Address + 2 + &H20)
             TextBox宽带噪声开启阀值.Text = CStr(tempdata >> 7)
             TextBox宽带关闭阀值.Text = CStr(tempdata And &H7F)
-            ChNo = &H3B0
+            Address = &H3B0
             ' The narrow-band pair is at 0x3D1 and 0x3D2 and is packed the same way.
-            tempdata = Channel_Data_Byte(ChNo + 1 + &H20)
-            tempdata = (tempdata << 8) Or Channel_Data_Byte(ChNo + 2 + &H20)
+            tempdata = Channel_Data_Byte(Address + 1 + &H20)
+            tempdata = (tempdata << 8) Or Channel_Data_Byte(Address + 2 + &H20)
             TextBox窄带开启阀值.Text = CStr(tempdata >> 7)
             TextBox窄带关闭阀值.Text = CStr(tempdata And &H7F)
 
-            ChNo = &H420
+            Address = &H420
             ' Squelch levels are stored as 137 minus the shown value: a byte of 100 shows as 37.
-            TextBox调试静噪等级1级.Text = CStr(137 - Channel_Data_Byte(ChNo + 1))
-            TextBox调试静噪等级9级.Text = CStr(137 - Channel_Data_Byte(ChNo + 9))
+            TextBox调试静噪等级1级.Text = CStr(137 - Channel_Data_Byte(Address + 1))
+            TextBox调试静噪等级9级.Text = CStr(137 - Channel_Data_Byte(Address + 9))
 
-            ChNo = &H460
-            TextBox调试VOX等级1级.Text = CStr(Channel_Data_Byte(ChNo + 0))
-            TextBox调试VOX等级9级.Text = CStr(Channel_Data_Byte(ChNo + 8))
-            ChNo = &H470
+            Address = &H460
+            TextBox调试VOX等级1级.Text = CStr(Channel_Data_Byte(Address + 0))
+            TextBox调试VOX等级9级.Text = CStr(Channel_Data_Byte(Address + 8))
+            Address = &H470
             ' The close threshold is level 1 minus the byte at 0x470, using the text just written
             ' above, which converts back to a number. Level "40" with byte 5 gives 35, and the
             ' result can go negative.
-            TextBoxVOX关闭阀值.Text = TextBox调试VOX等级1级.Text - Channel_Data_Byte(ChNo + 0)
-            ChNo = &H480
-            TextBox宽频偏.Text = CStr(Channel_Data_Byte(ChNo))
-            TextBox宽CTC频偏.Text = CStr(Channel_Data_Byte(ChNo + 1))
-            TextBox宽DCS频偏.Text = CStr(Channel_Data_Byte(ChNo + 2))
-            TextBox宽DTMF幅度.Text = CStr(Channel_Data_Byte(ChNo + 3))
-            TextBox宽1750幅度.Text = CStr(Channel_Data_Byte(ChNo + 4))
-            TextBox宽4095MHZ频偏.Text = CStr(Channel_Data_Byte(ChNo + 5))
-            TextBox宽4550MHZ频偏.Text = CStr(Channel_Data_Byte(ChNo + 6))
-            ChNo = &H490
-            TextBox窄频偏.Text = CStr(Channel_Data_Byte(ChNo))
-            TextBox窄CTC频偏.Text = CStr(Channel_Data_Byte(ChNo + 1))
-            TextBox窄DCS频偏.Text = CStr(Channel_Data_Byte(ChNo + 2))
-            TextBox窄DTMF幅度.Text = CStr(Channel_Data_Byte(ChNo + 3))
-            TextBox窄1750幅度.Text = CStr(Channel_Data_Byte(ChNo + 4))
-            TextBox窄4095MHZ频偏.Text = CStr(Channel_Data_Byte(ChNo + 5))
-            TextBox窄4550MHZ频偏.Text = CStr(Channel_Data_Byte(ChNo + 6))
+            TextBoxVOX关闭阀值.Text = TextBox调试VOX等级1级.Text - Channel_Data_Byte(Address + 0)
+            Address = &H480
+            TextBox宽频偏.Text = CStr(Channel_Data_Byte(Address))
+            TextBox宽CTC频偏.Text = CStr(Channel_Data_Byte(Address + 1))
+            TextBox宽DCS频偏.Text = CStr(Channel_Data_Byte(Address + 2))
+            TextBox宽DTMF幅度.Text = CStr(Channel_Data_Byte(Address + 3))
+            TextBox宽1750幅度.Text = CStr(Channel_Data_Byte(Address + 4))
+            TextBox宽4095MHZ频偏.Text = CStr(Channel_Data_Byte(Address + 5))
+            TextBox宽4550MHZ频偏.Text = CStr(Channel_Data_Byte(Address + 6))
+            Address = &H490
+            TextBox窄频偏.Text = CStr(Channel_Data_Byte(Address))
+            TextBox窄CTC频偏.Text = CStr(Channel_Data_Byte(Address + 1))
+            TextBox窄DCS频偏.Text = CStr(Channel_Data_Byte(Address + 2))
+            TextBox窄DTMF幅度.Text = CStr(Channel_Data_Byte(Address + 3))
+            TextBox窄1750幅度.Text = CStr(Channel_Data_Byte(Address + 4))
+            TextBox窄4095MHZ频偏.Text = CStr(Channel_Data_Byte(Address + 5))
+            TextBox窄4550MHZ频偏.Text = CStr(Channel_Data_Byte(Address + 6))
 
         End If
     End Sub

@@ -41,7 +41,7 @@ Module publicva
     Public Language As String = "en"        '语言 默认英文
     Public Type As String = "KP49"          '类型
 
-    Public F_COM_TrueOrFlase As Boolean = False  '串口通信结果标志
+    Public F_COM_OpenFailed As Boolean = False  '串口通信结果标志
     Public RSR232Stact As Integer = 0            '串口通信过程记数
     Public F_RSR232_End As Boolean = False       '串口通信过程结束标志
     Public F_None As Boolean = False

@@ -65,7 +65,7 @@ Public Class 写频提示框
         End If
 
         ' Success closes at once; failure disables Button1 until Button2 stops the transfer.
-        If F_COM_TrueOrFlase = True Then
+        If F_COM_OpenFailed = True Then
             Me.Close()
         Else
             Me.Button1.Enabled = False          '禁止写频操作

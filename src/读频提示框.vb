@@ -54,7 +54,7 @@ Public Class 读频提示框
             Me.ProgressBar读频.Maximum = 5400
         End If
 
-        If F_COM_TrueOrFlase Then
+        If F_COM_OpenFailed Then
             Me.Close()
         Else
             ' Button1 stays disabled until Button2 re-enables it, so a second read cannot start
