@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Issue 3's jobs, through Form1 as the program makes it (My.Forms' default instance).
+' Form1's jobs, through Form1 as the program makes it (My.Forms' default instance).
 Public Class FormTests
     ' Types text into a grid cell as a user does and leaves the cell.
     Friend Shared Sub Type(ByVal f As SMP328U04.Form1, ByVal col As Integer, ByVal row As Integer, ByVal text As String)

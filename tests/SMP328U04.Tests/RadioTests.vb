@@ -27,7 +27,7 @@ Public Class RadioLink
     End Sub
 End Class
 
-' Issue 4's jobs, through Form1 and its dialogs as the program joins them, against the stand-in radio.
+' Reading and writing the radio, through Form1 and its dialogs as the program joins them, against the stand-in radio.
 Public Class RadioTests
     Implements IClassFixture(Of RadioLink)
     Private ReadOnly Link As RadioLink

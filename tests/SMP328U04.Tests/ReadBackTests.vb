@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-' Issue 5: the channel read-back and the working-channel boxes.
+' The channel read-back and the working-channel boxes.
 Public Class ReadBackTests
     <Fact>
     Public Sub WrittenTableReadsBackIntoTheSameRows()
