@@ -4,21 +4,21 @@ Module publicva
     Public Const C_UART_COM_START As Integer = &HA3
     Public Const C_UART_COM_TURE As Integer = &HA2
     Public Const C_UART_COM_ERROR As Integer = &HA1
-    Public Const C_UART_COM_WRITEDATA As Integer = &H55S
-    Public Const C_UART_COM_READDATA As Integer = &H52S
-    Public Const C_UART_COM_CLOSE As Integer = &H53S
-    Public Const C_UART_COM_Restart As Byte = &H1S
-    Public Const C_UART_COM_NotChanged As Byte = &H0S
-    Public Const C_UART_COM_TX As Byte = &H2S
-    Public Const C_UART_COM_RX As Byte = &H3S
+    Public Const C_UART_COM_WRITEDATA As Integer = &H55
+    Public Const C_UART_COM_READDATA As Integer = &H52
+    Public Const C_UART_COM_CLOSE As Integer = &H53
+    Public Const C_UART_COM_Restart As Byte = &H1
+    Public Const C_UART_COM_NotChanged As Byte = &H0
+    Public Const C_UART_COM_TX As Byte = &H2
+    Public Const C_UART_COM_RX As Byte = &H3
     ''' <summary>
     ''' Sixteen bytes per transfer; progress maxima multiply entry counts by this.
     ''' </summary>
-    Public Const C_UART_RWDATALength As Byte = &H10S
+    Public Const C_UART_RWDATALength As Byte = &H10
     ''' <summary>
     ''' &amp;H12C is 300.
     ''' </summary>
-    Public Const C_UART_TIMEOUT As Integer = &H12CS
+    Public Const C_UART_TIMEOUT As Integer = &H12C
 
     Public Const C_ParrwordAddress As Integer = &HAC
     Public Const C_CHAddress As Integer = &HD40
@@ -55,8 +55,8 @@ Module publicva
     Public Rsr232ReceivedBuffe_Index As Integer = 0
     Public Rsr232SendBuffe(100) As Byte
     Public DataTAB_Index As Integer = 0
-    Public RSR232Page As Byte = &H0S             '地址页
-    Public RSR232Add As Byte = &H0S              '地址
+    Public RSR232Page As Byte = &H0              '地址页
+    Public RSR232Add As Byte = &H0               '地址
     Public RSR232ByteJS As Byte = C_UART_RWDATALength
 
 #End Region
@@ -105,7 +105,7 @@ Module publicva
     ''' <summary>
     ''' Two entries give UBound 1 and a progress maximum of 16.
     ''' </summary>
-    Public Parrword_I2CAddress_TAB() As Integer = New Integer() {&HA0, &HA0S}
+    Public Parrword_I2CAddress_TAB() As Integer = New Integer() {&HA0, &HA0}
 #End Region
 
 #Region "串口通信时读写的各种状态标志"
