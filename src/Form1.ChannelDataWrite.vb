@@ -922,7 +922,6 @@ Partial Public Class Form1
         Address = &H750
 
         ' 0x750 holds the name table size minus 2, which is 34.
-
         '---------------------------------------------------------菜单 FLAG表
         Channel_Data_Byte(Address) = UBound(NAME_data) + 1 - 2
         Address = &H751
@@ -1125,7 +1124,6 @@ Partial Public Class Form1
             Channel_Data_Byte(Song_Addr3 + i * 2) = Temp_TAB(i * 2)
             Channel_Data_Byte(Song_Addr3 + 1 + i * 2) = Temp_TAB(i * 2 + 1)
         Next
-
     End Sub
 
 End Class
